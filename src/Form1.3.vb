@@ -1,0 +1,254 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.Data.OleDb
+Imports System.Xml
+Imports System.Xml.XPath
+Imports System.IO
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents eklenti As System.Windows.Forms.ComboBox
+    Friend WithEvents OrnekYaz As System.Windows.Forms.RichTextBox
+    Dim path As String
+#Region "ARAMA"
+
+    ''' <summary>
+    ''' Whitespace-only input shows a prompt. Otherwise the word is encoded into an element name,
+    ''' looked up in the XML file at path, and the entry's first child is shown as the meaning and
+    ''' its second child as the example. Any exception, such as a missing file, a bad expression or
+    ''' a short entry, ends the handler through the empty Catch with no message.
+    ''' </summary>
+    Private Sub Ara_Dugmesi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ara_Dugmesi.Click
+
+        ' This runs before the empty check, so it runs on every click, including empty ones.
+        zONKLAT()
+        Try
+            ' Trim already strips both ends, so input made only of spaces counts as empty.
+            If eklenti.Text.Trim.TrimStart().TrimEnd() = "" Then
+                ' The prompt is shown enlarged. The zoom is set back to 1 before any result is
+                ' written, so results never keep this size.
+                Oku.ZoomFactor = 2
+                Oku.Text = "First You Have To write a word to search"
+                OrnekYaz.Text = ""
+                GroupBox1.Text = "RenbeRio Dictionary :"
+                eklenti.Focus()
+                Exit Sub
+
+            End If
+            ' Reset here so that both the not-found message and found entries show at normal size.
+            Oku.ZoomFactor = 1
+            ' Called only for non-empty input, after the prompt path has exited.
+            AraEkleri()
+            Dim kelime As String = eklenti.Text.Trim.ToLower
+            Dim boslukyap As String = "boslukverbir"
+            Dim bosluktemizle As String = boslukyap
+            ' An element name cannot contain a space, so each space becomes a letters-only token.
+            ' For example, "ice cream" becomes "iceboslukverbircream" and is looked up as one
+            ' element.
+            kelime = kelime.Replace(" ", "boslukverbir")
+            kelime = kelime.Replace(bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            kelime = kelime.Replace(bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle & bosluktemizle, boslukyap)
+            ' Each character below is not allowed in an XML name or XPath step, so it is swapped
+            ' for a token. Every token is lowercase ASCII letters only, so no later Replace in
+            ' this list can match inside an earlier token. A new token must follow the same rule.
+            kelime = kelime.Replace("'", "yukaridannokta")
+            kelime = kelime.Replace("&", "veisaretiatbir")
+            kelime = kelime.Replace("?", "soruisaretide")
+            kelime = kelime.Replace("(", "parantezacbir")
+            kelime = kelime.Replace(")", "parentezkapatbir")
+            kelime = kelime.Replace(":", "ikinoktalarim")
+            kelime = kelime.Replace("*", "yildizatbir")
+            kelime = kelime.Replace("@", "mailisreti")
+            kelime = kelime.Replace(">", "sagaisaretial")
+            kelime = kelime.Replace("<", "solisareetiat")
+            kelime = kelime.Replace("""", "yyuikiliatbak")
+            kelime = kelime.Replace(";", "noktaiilivirgul")
+            kelime = kelime.Replace(",", "sadevirgull")
+            kelime = kelime.Replace(".", "nokktaalabirrt")
+            kelime = kelime.Replace("=", "esittlettisat")
+            ' Digits are encoded as well because an element name cannot start with one. For
+            ' example, "3d" becomes "ucrakkkamid".
+            kelime = kelime.Replace("1", "birrrakkami")
+            kelime = kelime.Replace("2", "ikiraakkami")
+            kelime = kelime.Replace("3", "ucrakkkami")
+            kelime = kelime.Replace("4", "dortrakkammi")
+            kelime = kelime.Replace("5", "besrakkamim")
+            kelime = kelime.Replace("6", "altirakkamih")
+            kelime = kelime.Replace("7", "yedirakkamik")
+            kelime = kelime.Replace("8", "sekizrakkamiu")
+            kelime = kelime.Replace("9", "dokuzrakkamiu")
+            kelime = kelime.Replace("0", "sifirrakkamii")
+            kelime = kelime.Replace("+", "artiisaretibu")
+            kelime = kelime.Replace("%", "yuzdesisareti")
+            kelime = kelime.Replace("#", "kareletisaretle")
+            kelime = kelime.Replace("!", "unlemijsareti")
+            kelime = kelime.Replace("`", "yukaridancizv")
+            kelime = kelime.Replace("~", "dalgalisareti")
+            kelime = kelime.Replace("$", "abddolarisaret")
+            kelime = kelime.Replace("_", "alttandevamivarisaret")
+            kelime = kelime.Replace("\", "boluisaretibi")
+            kelime = kelime.Replace("/", "ayirimbiraze")
+            kelime = kelime.Replace("|", "duzcizkiayirt")
+            kelime = kelime.Replace("{", "fensicizgipar")
+            kelime = kelime.Replace("}", "fenparkapamay")
+            kelime = kelime.Replace("[", "koseliparenac")
+            kelime = kelime.Replace("]", "koselikapatis")
+            ' These Turkish and accented letters are also stored as tokens, so entries for them
+            ' must use the same token names in the file.
+            kelime = kelime.Replace("ğ", "kucukyumsakg")
+            kelime = kelime.Replace("Ğ", "buyukyumusakg")
+            kelime = kelime.Replace("ü", "kucukuharfili")
+            kelime = kelime.Replace("Ü", "buyukufilis")
+            kelime = kelime.Replace("İ", "iharfiturkcezi")
+            kelime = kelime.Replace("I", "buyukihazzazz")
+            kelime = kelime.Replace("ı", "kucukiturkchesi")
+            kelime = kelime.Replace("ö", "osubunasossdd")
+            kelime = kelime.Replace("Ö", "okkkuzunosuhar")
+            kelime = kelime.Replace("Ç", "chdemekicinsih")
+            kelime = kelime.Replace("ç", "koocukchmmmmmm")
+            kelime = kelime.Replace("é", "yuumeeeseeeee")
+
+            ' The whole file is read from disk on every search. path must hold a readable file
+            ' before the first click, or Load throws and nothing is shown.
+            Dim xmldoc As New XmlDocument
+            xmldoc.Load(path)
+            Dim xmlnode As XmlNodeList
+            Dim xmlnode1 As XmlNode
+            ' Only direct children of the YesRenbeRioSoftware root are searched. A character not
+            ' covered above, such as ^, leaves an invalid expression that throws.
+            xmlnode = xmldoc.SelectNodes("/YesRenbeRioSoftware/" & kelime)
+            If xmlnode.Count = 0 Then
+                GrupIsmi()
+                ' The message uses the text as typed, not the encoded name.
+                Dim A1 As String = StrConv(eklenti.Text.Trim.TrimStart().TrimEnd(), VbStrConv.ProperCase)
+                Dim text1 As String = "Unfortunately " & A1 & " can't be found in RenbeRio Dictionary. If You know the meaning please click the add button to add."
+                ' ProperCase runs on the whole sentence, so every word is capitalized, including
+                ' the searched word.
+                Dim textDuzelt As String = StrConv(text1, VbStrConv.ProperCase)
+                Oku.Text = textDuzelt
+                OrnekYaz.Text = ""
+                Exit Sub
+            Else
+                ' If several elements share the name, each pass overwrites the boxes, so only the
+                ' last match stays visible.
+                For Each xmlnode1 In xmlnode
+                    ' An entry needs at least two child nodes. Comments count as child nodes. If
+                    ' there are fewer than two, Item returns Nothing and the next access throws.
+                    Dim A As Object = xmlnode1.ChildNodes.Item(0).InnerText
+                    Dim B As Object = xmlnode1.ChildNodes.Item(1).InnerText
+                    Dim temizleme As String = kelime
+                    temizleme = temizleme.Replace("boslukverbir", " ")
+                    temizleme = temizleme.Replace(boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace(boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap & boslukyap, bosluktemizle)
+                    temizleme = temizleme.Replace("yukaridannokta", "'")
+                    temizleme = temizleme.Replace("veisaretiatbir", "&")
+                    temizleme = temizleme.Replace("soruisaretide", "?")
+                    temizleme = temizleme.Replace("parantezacbir", "(")
+                    temizleme = temizleme.Replace("parentezkapatbir", ")")
+                    temizleme = temizleme.Replace("ikinoktalarim", ":")
+                    temizleme = temizleme.Replace("yildizatbir", "*")
+                    temizleme = temizleme.Replace("mailisreti", "@")
+                    temizleme = temizleme.Replace("sagaisaretial", ">")
+                    temizleme = temizleme.Replace("solisareetiat", "<")
+                    temizleme = temizleme.Replace("yyuikiliatbak", """")
+                    temizleme = temizleme.Replace("noktaiilivirgul", ";")
+                    temizleme = temizleme.Replace("sadevirgull", ",")
+                    temizleme = temizleme.Replace("nokktaalabirrt", ".")
+                    temizleme = temizleme.Replace("esittlettisat", "=")
+                    temizleme = temizleme.Replace("birrrakkami", "1")
+                    temizleme = temizleme.Replace("ikiraakkami", "2")
+                    temizleme = temizleme.Replace("ucrakkkami", "3")
+                    temizleme = temizleme.Replace("dortrakkammi", "4")
+                    temizleme = temizleme.Replace("besrakkamim", "5")
+                    temizleme = temizleme.Replace("altirakkamih", "6")
+                    temizleme = temizleme.Replace("yedirakkamik", "7")
+                    temizleme = temizleme.Replace("sekizrakkamiu", "8")
+                    temizleme = temizleme.Replace("dokuzrakkamiu", "9")
+                    temizleme = temizleme.Replace("sifirrakkamii", "0")
+                    temizleme = temizleme.Replace("artiisaretibu", "+")
+                    temizleme = temizleme.Replace("yuzdesisareti", "%")
+                    temizleme = temizleme.Replace("kareletisaretle", "#")
+                    temizleme = temizleme.Replace("unlemijsareti", "!")
+                    temizleme = temizleme.Replace("yukaridancizv", "`")
+                    temizleme = temizleme.Replace("dalgalisareti", "~")
+                    temizleme = temizleme.Replace("abddolarisaret", "$")
+                    temizleme = temizleme.Replace("alttandevamivarisaret", "_")
+                    temizleme = temizleme.Replace("boluisaretibi", "\")
+                    temizleme = temizleme.Replace("ayirimbiraze", "/")
+                    temizleme = temizleme.Replace("duzcizkiayirt", "|")
+                    temizleme = temizleme.Replace("fensicizgipar", "{")
+                    temizleme = temizleme.Replace("fenparkapamay", "}")
+                    temizleme = temizleme.Replace("koseliparenac", "[")
+                    temizleme = temizleme.Replace("koselikapatis", "]")
+                    temizleme = temizleme.Replace("kucukyumsakg", "ğ")
+                    temizleme = temizleme.Replace("buyukyumusakg", "Ğ")
+                    temizleme = temizleme.Replace("kucukuharfili", "ü")
+                    temizleme = temizleme.Replace("buyukufilis", "Ü")
+                    temizleme = temizleme.Replace("iharfiturkcezi", "İ")
+                    temizleme = temizleme.Replace("buyukihazzazz", "I")
+                    temizleme = temizleme.Replace("kucukiturkchesi", "ı")
+                    temizleme = temizleme.Replace("osubunasossdd", "ö")
+                    temizleme = temizleme.Replace("Ö", "okkkuzunosuhar")
+                    temizleme = temizleme.Replace("chdemekicinsih", "Ç")
+                    temizleme = temizleme.Replace("koocukchmmmmmm", "ç")
+                    temizleme = temizleme.Replace("yuumeeeseeeee", "é")
+                    ' A and B are declared as Object. Under Option Strict Off, the results are
+                    ' converted to String late, when they reach StrConv.
+                    A = Kisalt.CeviriYap(A)
+                    B = Kisalt.CeviriYap(B)
+                    ' Called once per matching element, before that element's text is written.
+                    GrupIsmi()
+                    ' ProperCase capitalizes the first letter of every word in the meaning and the
+                    ' example, whatever case the file stores.
+                    Dim ARatext As String = StrConv(A, VbStrConv.ProperCase)
+                    Dim OrnekYaztext As String = StrConv(B, VbStrConv.ProperCase)
+                    Oku.Text = ARatext
+                    OrnekYaz.Text = OrnekYaztext
+
+                Next
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+#End Region
+
+End Class

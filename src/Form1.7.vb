@@ -1,0 +1,439 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Durum As System.Windows.Forms.Label
+
+    Private Sub SaveOlacakbu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveOlacakbu.Click
+
+        Try
+
+
+            If SilinAdi.Text.Trim.TrimEnd.TrimStart = "" Then
+
+                MsgBox("To Edit A Word First" & vbCrLf & "You Have To Select A Word" & vbCrLf & "From List On Your Left")
+
+            ElseIf SilinAdi.Text.Trim.TrimEnd.TrimStart = "  " Then
+
+                MsgBox("To Edit A Word First" & vbCrLf & "You Have To Select A Word" & vbCrLf & "From List On Your Left")
+
+            ElseIf TextBox5.Text.Trim.TrimEnd.TrimStart = "" Then
+
+                MsgBox("You have to write meaning of" & vbCrLf & SilinAdi.Text.Trim.TrimEnd.TrimStart.ToUpper & " to second box.")
+                TextBox5.Text = ""
+                TextBox5.BackColor = Color.LightYellow
+                TextBox5.Focus()
+
+            ElseIf TextBox6.Text.Trim.TrimEnd.TrimStart = "" Then
+
+                MsgBox("You have to write a sentence with" & vbCrLf & SilinAdi.Text.Trim.TrimEnd.TrimStart.ToUpper & " , in it to thirth box.")
+                TextBox6.Text = ""
+                TextBox6.BackColor = Color.LightYellow
+                TextBox6.Focus()
+
+            Else
+
+                Dim writingstyle, SilAdi, araboyyle, yaziyotherstyle As String
+                SilAdi = SilinAdi.Text.TrimStart.TrimEnd.Trim.ToLower.Replace("  ", " ")
+                SilAdi = SilinAdi.Text.Trim.ToLower.Replace(vbLf, " ")
+                SilAdi = SilinAdi.Text.Trim.ToLower.Replace(vbCr, " ")
+                yaziyotherstyle = "boslukverbir"
+                writingstyle = yaziyotherstyle
+                SilAdi = SilAdi.Replace(" ", "boslukverbir")
+                SilAdi = SilAdi.Replace(writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace(writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle & writingstyle, yaziyotherstyle)
+                SilAdi = SilAdi.Replace("'", "yukaridannokta")
+                SilAdi = SilAdi.Replace("&", "veisaretiatbir")
+                SilAdi = SilAdi.Replace("?", "soruisaretide")
+                SilAdi = SilAdi.Replace("(", "parantezacbir")
+                SilAdi = SilAdi.Replace(")", "parentezkapatbir")
+                SilAdi = SilAdi.Replace(":", "ikinoktalarim")
+                SilAdi = SilAdi.Replace("*", "yildizatbir")
+                SilAdi = SilAdi.Replace("@", "mailisreti")
+                SilAdi = SilAdi.Replace(">", "sagaisaretial")
+                SilAdi = SilAdi.Replace("<", "solisareetiat")
+                SilAdi = SilAdi.Replace("""", "yyuikiliatbak")
+                SilAdi = SilAdi.Replace(";", "noktaiilivirgul")
+                SilAdi = SilAdi.Replace(",", "sadevirgull")
+                SilAdi = SilAdi.Replace(".", "nokktaalabirrt")
+                SilAdi = SilAdi.Replace("=", "esittlettisat")
+                SilAdi = SilAdi.Replace("1", "birrrakkami")
+                SilAdi = SilAdi.Replace("2", "ikiraakkami")
+                SilAdi = SilAdi.Replace("3", "ucrakkkami")
+                SilAdi = SilAdi.Replace("4", "dortrakkammi")
+                SilAdi = SilAdi.Replace("5", "besrakkamim")
+                SilAdi = SilAdi.Replace("6", "altirakkamih")
+                SilAdi = SilAdi.Replace("7", "yedirakkamik")
+                SilAdi = SilAdi.Replace("8", "sekizrakkamiu")
+                SilAdi = SilAdi.Replace("9", "dokuzrakkamiu")
+                SilAdi = SilAdi.Replace("0", "sifirrakkamii")
+                SilAdi = SilAdi.Replace("+", "artiisaretibu")
+                SilAdi = SilAdi.Replace("%", "yuzdesisareti")
+                SilAdi = SilAdi.Replace("#", "kareletisaretle")
+                SilAdi = SilAdi.Replace("!", "unlemijsareti")
+                SilAdi = SilAdi.Replace("`", "yukaridancizv")
+                SilAdi = SilAdi.Replace("~", "dalgalisareti")
+                SilAdi = SilAdi.Replace("$", "abddolarisaret")
+                SilAdi = SilAdi.Replace("_", "alttandevamivarisaret")
+                SilAdi = SilAdi.Replace("\", "boluisaretibi")
+                SilAdi = SilAdi.Replace("/", "ayirimbiraze")
+                SilAdi = SilAdi.Replace("|", "duzcizkiayirt")
+                SilAdi = SilAdi.Replace("{", "fensicizgipar")
+                SilAdi = SilAdi.Replace("}", "fenparkapamay")
+                SilAdi = SilAdi.Replace("[", "koseliparenac")
+                SilAdi = SilAdi.Replace("]", "koselikapatis")
+                SilAdi = SilAdi.Replace("ğ", "kucukyumsakg")
+                SilAdi = SilAdi.Replace("Ğ", "buyukyumusakg")
+                SilAdi = SilAdi.Replace("ü", "kucukuharfili")
+                SilAdi = SilAdi.Replace("Ü", "buyukufilis")
+                SilAdi = SilAdi.Replace("İ", "iharfiturkcezi")
+                SilAdi = SilAdi.Replace("I", "buyukihazzazz")
+                SilAdi = SilAdi.Replace("ı", "kucukiturkchesi")
+                SilAdi = SilAdi.Replace("ö", "osubunasossdd")
+                SilAdi = SilAdi.Replace("Ö", "okkkuzunosuhar")
+                SilAdi = SilAdi.Replace("Ç", "chdemekicinsih")
+                SilAdi = SilAdi.Replace("ç", "koocukchmmmmmm")
+                SilAdi = SilAdi.Replace("é", "yuumeeeseeeee")
+                Dim xmlXML As New Xml.XmlDocument
+                xmlXML.Load(path)
+                Dim xmlSAX As Xml.XmlElement
+                Dim xmlDST As Xml.XmlNodeList
+                xmlDST = xmlXML.SelectNodes("/YesRenbeRioSoftware/" & SilAdi)
+                Dim xmlRoot As Xml.XmlElement = xmlXML.DocumentElement
+                Dim xmlQuery As String = "/YesRenbeRioSoftware/" & SilAdi
+                Dim xmlNode As Xml.XmlNode = xmlXML.SelectSingleNode(xmlQuery)
+                xmlRoot.RemoveChild(xmlNode)
+                xmlXML.Save(path)
+
+                Dim xmlNew, xmlEkle As Xml.XmlElement
+                xmlSAX = xmlXML.SelectSingleNode("//YesRenbeRioSoftware")
+
+                xmlEkle = xmlXML.CreateElement(SilAdi.Replace("boslukverbirboslukverbir", "boslukverbir"))
+                Dim araxinnen As String
+                xmlNew = xmlXML.CreateElement("agsmeans".ToLower)
+                araxinnen = TextBox5.Text.Trim.ToLower.Replace("  ", " ")
+                araxinnen = TextBox5.Text.Replace(vbCr, " ")
+                araxinnen = Kisalt.CeviriYap(TextBox5.Text).TrimStart.TrimEnd.Replace(vbLf, " ")
+                xmlNew.InnerText = araxinnen
+                xmlEkle.AppendChild(xmlNew)
+
+                xmlNew = xmlXML.CreateElement("agsornek".ToLower)
+
+                Dim cummle As String
+                cummle = TextBox6.Text.Trim.ToLower.Replace("  ", " ")
+                cummle = TextBox6.Text.Trim.ToLower.Replace(vbCr, " ")
+                cummle = Kisalt.CeviriYap("* " & TextBox6.Text).TrimStart.TrimEnd.Replace(vbLf, " ")
+                xmlNew.InnerText = cummle
+                xmlEkle.AppendChild(xmlNew)
+
+                xmlSAX.AppendChild(xmlEkle)
+                xmlXML.Save(path)
+                Dim secili As String
+                secili = SilAdi
+                secili = secili.Replace("boslukverbir", " ")
+                secili = secili.Replace(yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace(yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle & yaziyotherstyle, writingstyle)
+                secili = secili.Replace("yukaridannokta", "'")
+                secili = secili.Replace("veisaretiatbir", "&")
+                secili = secili.Replace("soruisaretide", "?")
+                secili = secili.Replace("parantezacbir", "(")
+                secili = secili.Replace("parentezkapatbir", ")")
+                secili = secili.Replace("ikinoktalarim", ":")
+                secili = secili.Replace("yildizatbir", "*")
+                secili = secili.Replace("mailisreti", "@")
+                secili = secili.Replace("sagaisaretial", ">")
+                secili = secili.Replace("solisareetiat", "<")
+                secili = secili.Replace("yyuikiliatbak", """")
+                secili = secili.Replace("noktaiilivirgul", ";")
+                secili = secili.Replace("sadevirgull", ",")
+                secili = secili.Replace("nokktaalabirrt", ".")
+                secili = secili.Replace("esittlettisat", "=")
+                secili = secili.Replace("birrrakkami", "1")
+                secili = secili.Replace("ikiraakkami", "2")
+                secili = secili.Replace("ucrakkkami", "3")
+                secili = secili.Replace("dortrakkammi", "4")
+                secili = secili.Replace("besrakkamim", "5")
+                secili = secili.Replace("altirakkamih", "6")
+                secili = secili.Replace("yedirakkamik", "7")
+                secili = secili.Replace("sekizrakkamiu", "8")
+                secili = secili.Replace("dokuzrakkamiu", "9")
+                secili = secili.Replace("sifirrakkamii", "0")
+                secili = secili.Replace("artiisaretibu", "+")
+                secili = secili.Replace("yuzdesisareti", "%")
+                secili = secili.Replace("kareletisaretle", "#")
+                secili = secili.Replace("unlemijsareti", "!")
+                secili = secili.Replace("yukaridancizv", "`")
+                secili = secili.Replace("dalgalisareti", "~")
+                secili = secili.Replace("abddolarisaret", "$")
+                secili = secili.Replace("alttandevamivarisaret", "_")
+                secili = secili.Replace("boluisaretibi", "\")
+                secili = secili.Replace("ayirimbiraze", "/")
+                secili = secili.Replace("duzcizkiayirt", "|")
+                secili = secili.Replace("fensicizgipar", "{")
+                secili = secili.Replace("fenparkapamay", "}")
+                secili = secili.Replace("koseliparenac", "[")
+                secili = secili.Replace("koselikapatis", "]")
+                secili = secili.Replace("kucukyumsakg", "ğ")
+                secili = secili.Replace("buyukyumusakg", "Ğ")
+                secili = secili.Replace("kucukuharfili", "ü")
+                secili = secili.Replace("buyukufilis", "Ü")
+                secili = secili.Replace("iharfiturkcezi", "İ")
+                secili = secili.Replace("buyukihazzazz", "I")
+                secili = secili.Replace("kucukiturkchesi", "ı")
+                secili = secili.Replace("osubunasossdd", "ö")
+                secili = secili.Replace("Ö", "okkkuzunosuhar")
+                secili = secili.Replace("chdemekicinsih", "Ç")
+                secili = secili.Replace("koocukchmmmmmm", "ç")
+                secili = secili.Replace("yuumeeeseeeee", "é")
+                Dim gnd1, umg, ext1, ext2, umgSonuc As String
+                GroupBox2.Text = secili.ToUpper & " :"
+                ext1 = araxinnen
+                ext2 = cummle
+                ext1 = Kisalt.CeviriYap(ext1)
+                ext2 = Kisalt.CeviriYap(ext2)
+
+                gnd1 = "Editing details for " & secili & " :" & vbCrLf & vbCrLf & "Meaning : " & ext1 & vbCrLf & vbCrLf & "Using in sentence : " & ext2
+                araboyyle = StrConv(gnd1, vbProperCase)
+                EkCerkezleri.Text = araboyyle
+                umg = secili & " is been edited successfully." & vbCrLf & "You can see the details of your editing below."
+                umgSonuc = StrConv(umg, vbProperCase)
+                CerkezUstu.Text = umgSonuc
+                Call eklemeOKylendi()
+                Me.Text = "Successfully Edited"
+                Button9.Enabled = False
+            End If
+        Catch ex As Exception
+
+            Dim xar As String = "RenbeRio Dictionary Doesn't except this kind of Entry " & vbCrLf & "please check your characters end re-enter" & vbCrLf & "if there is any problem please let us know"
+            Dim yapistir As String
+            yapistir = StrConv(xar, vbProperCase)
+            MsgBox(yapistir)
+            SilinAdi.Text = ""
+
+
+        End Try
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+
+
+        On Error Resume Next
+        If eklenti.Text.Trim.TrimStart.TrimEnd.Length = 0 Then
+            MessageBox.Show("You didn't select any word to save." & vbCrLf & "To start saving first you have to" & vbCrLf & "select a word from list on your left." & vbCrLf & "( Double click on selected word !)", "You Didn't Select Any Word To Save", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+            Exit Sub
+        ElseIf ListBox1.SelectedItem = "" Then
+            MessageBox.Show("You didn't select any word to save." & vbCrLf & "To start saving first you have to" & vbCrLf & "select a word from list on your left." & vbCrLf & "( Double click on selected word !)", "You Didn't Select Any Word To Save", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+            Exit Sub
+        ElseIf Not ListBox1.SelectedItem = eklenti.Text.Trim.TrimStart.TrimEnd Then
+            MessageBox.Show("You didn't select any word to save." & vbCrLf & "To start saving first you have to" & vbCrLf & "select a word from list on your left." & vbCrLf & "( Double click on selected word !)", "You Didn't Select Any Word To Save", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+            eklenti.Text = ""
+            Exit Sub
+        Else
+
+
+            Dim fileName As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & "MeaningOf_" & eklenti.Text & ".txt"
+
+            Dim alt1, kopyayapistir, alt2, kes As String
+            kopyayapistir = vbCrLf & vbCrLf & vbCrLf & vbCrLf & "Saved From RenbeRio Dictionary" & " wordbook.example" & vbCrLf & DateTime.Now
+            alt1 = "Meaning Of " & eklenti.Text & " :" & vbCrLf & Oku.Text & vbCrLf
+            alt2 = vbCrLf & "Used In Example Sentence :" & vbCrLf & OrnekYaz.Text
+            kes = alt1 & alt2 & kopyayapistir
+            Dim add As New System.IO.StreamWriter(fileName)
+            If eklenti.Text.Length >= 1 Then
+                add.WriteLine(kes)
+                add.Close()
+
+                Dim answer1 As Windows.Forms.DialogResult = MessageBox.Show((eklenti.Text.ToUpper & " is been saved on your desktop." & vbCrLf & vbCrLf & "Would You Like to See The Saved File Now ?"), ((eklenti.Text.ToUpper & " is been saved !")), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                Select Case answer1
+
+                    Case System.Windows.Forms.DialogResult.Yes
+                        Process.Start(fileName)
+
+                    Case System.Windows.Forms.DialogResult.No
+
+                End Select
+
+            End If
+
+        End If
+    End Sub
+#Region "Kullanici Adi Ve Sifre Kontrolu"
+    Dim Saykackere As Integer
+    Private Sub Pasorusu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pasorusu.Click
+        On Error Resume Next
+        Dim Tups, kullanici As String
+        kullanici = User.Text
+        Tups = Pass.Text
+        Dim keyUser, keyTups As Microsoft.Win32.RegistryKey
+
+        keyUser = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{ECB444C0-E9A1-4c7c-9B3C-64C6D16C0708}")
+
+        If keyUser Is Nothing Then
+
+            Exit Sub
+
+        Else
+
+            If kullanici = keyUser.GetValue("MicSoad") Then
+
+                If Tups = keyUser.GetValue("MicSoPs") Then
+
+                    MsgBox(keyUser.GetValue("MicSoad") & " loged in Successfully !" & vbCrLf & "You can add and edit now")
+                    Dim keym As Microsoft.Win32.RegistryKey
+                    keym = Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CLSID\{AA830B48-698B-4dbc-AC04-F2B7DF9CBA1E}")
+                    keym.SetValue("AddEdit", "Ok")
+                    SifreDurumu.Text = "You're logged to add. Don't Forget! To clean your password after you add your word(s) please don't forget to logout."
+                    Durum.Text = "You're logged to edit. Don't Forget! To clean your password after you add your word(s) please don't forget to logout."
+                    CerkezUstu.Text = ""
+                    EkCerkezleri.Text = ""
+                    Call DugmelerACkapa()
+                    Me.Text = "RenbeRio Dictionary Add New"
+                    Call ekBos()
+                    Call Panler()
+                    Button12.Enabled = False
+                    Button9.Enabled = False
+                    Button10.Enabled = False
+                    Panel2.Visible = True
+                    Call YaziSekilleri()
+                    TextBox1.Focus()
+                    keym.Close()
+                    keym = Nothing
+
+
+                    keyUser.Close()
+                    keyUser = Nothing
+
+
+                Else
+
+                    Saykackere = Saykackere + 1
+                    MsgBox("Password not found.  Please try again", 48, Me.Text)
+                    keyUser.Close()
+                    keyUser = Nothing
+                    If Saykackere >= 4 Then
+
+                        MsgBox("Too many failed login attempts", 48, Me.Text)
+                        Button11.PerformClick()
+                        Me.Refresh()
+                        keyUser.Close()
+                        keyUser = Nothing
+
+                        Exit Sub
+                    End If
+
+
+
+                    Exit Sub
+                End If
+            Else
+
+                Saykackere = Saykackere + 1
+                MsgBox("User Name not found.  Please try again", 48, Me.Text)
+                keyUser.Close()
+                keyUser = Nothing
+                If Saykackere >= 4 Then
+
+                    MsgBox("Too many failed login attempts", 48, Me.Text)
+                    Button11.PerformClick()
+                    Me.Refresh()
+                    keyUser.Close()
+                    keyUser = Nothing
+
+                    Exit Sub
+                End If
+
+
+                Exit Sub
+            End If
+
+        End If
+        keyUser.Close()
+        keyUser = Nothing
+    End Sub
+    Private Sub YokMuysaDol()
+
+        Dim keyUser As Microsoft.Win32.RegistryKey
+
+        On Error Resume Next
+
+        keyUser = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{ECB444C0-E9A1-4c7c-9B3C-64C6D16C0708}")
+
+        If keyUser Is Nothing Then
+            Dim sifreFormu As New Password
+            sifreFormu.Show()
+
+
+            Exit Sub
+        Else
+
+            Exit Sub
+
+        End If
+
+    End Sub
+#End Region
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        On Error Resume Next
+        Dim ok As New Password
+        ok.Show()
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        On Error Resume Next
+        Button11.PerformClick()
+
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        On Error Resume Next
+        Dim bar As New Password
+        bar.Show()
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        On Error Resume Next
+        Dim tar As New Password
+        tar.Show()
+
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        On Error Resume Next
+        Button11.PerformClick()
+
+    End Sub
+End Class
