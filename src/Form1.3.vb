@@ -251,4 +251,48 @@ Partial Public Class Form1
 
 #End Region
 
+    ''' <summary>
+    ''' Opens the data file beside the program and lists each entry's word, as Add lists it, in
+    ''' the three word lists. A dictionary with a password asks for it again on each run.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        path = System.IO.Path.Combine(Application.StartupPath, "dictionary.xml")
+        Dim xmldoc As New XmlDocument
+        xmldoc.Load(path)
+        For Each xmlnode1 As XmlNode In xmldoc.DocumentElement.SelectNodes("*")
+            Dim kelime As String = KelimeyiCoz(xmlnode1.Name)
+            eklenti.Items.Add(kelime)
+            ListBox1.Items.Add(kelime)
+            EditYapilcak.Items.Add(kelime)
+        Next
+        If Not Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{ECB444C0-E9A1-4c7c-9B3C-64C6D16C0708}") Is Nothing Then
+            Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CLSID\{AA830B48-698B-4dbc-AC04-F2B7DF9CBA1E}").DeleteValue("AddEdit", False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Turns an element name back into the word as typed and lowercases it: each token that the
+    ''' search and Add put in place of a space, symbol, digit or letter becomes that character.
+    ''' </summary>
+    Private Function KelimeyiCoz(ByVal ad As String) As String
+        Dim isaretler() As String = {"boslukverbir", " ", "yukaridannokta", "'", "veisaretiatbir", "&", _
+            "soruisaretide", "?", "parantezacbir", "(", "parentezkapatbir", ")", "ikinoktalarim", ":", _
+            "yildizatbir", "*", "mailisreti", "@", "sagaisaretial", ">", "solisareetiat", "<", _
+            "yyuikiliatbak", """", "noktaiilivirgul", ";", "sadevirgull", ",", "nokktaalabirrt", ".", _
+            "esittlettisat", "=", "birrrakkami", "1", "ikiraakkami", "2", "ucrakkkami", "3", _
+            "dortrakkammi", "4", "besrakkamim", "5", "altirakkamih", "6", "yedirakkamik", "7", _
+            "sekizrakkamiu", "8", "dokuzrakkamiu", "9", "sifirrakkamii", "0", "artiisaretibu", "+", _
+            "yuzdesisareti", "%", "kareletisaretle", "#", "unlemijsareti", "!", "yukaridancizv", "`", _
+            "dalgalisareti", "~", "abddolarisaret", "$", "alttandevamivarisaret", "_", "boluisaretibi", "\", _
+            "ayirimbiraze", "/", "duzcizkiayirt", "|", "fensicizgipar", "{", "fenparkapamay", "}", _
+            "koseliparenac", "[", "koselikapatis", "]", "kucukyumsakg", "ğ", "buyukyumusakg", "Ğ", _
+            "kucukuharfili", "ü", "buyukufilis", "Ü", "iharfiturkcezi", "İ", "buyukihazzazz", "I", _
+            "kucukiturkchesi", "ı", "osubunasossdd", "ö", "okkkuzunosuhar", "Ö", "chdemekicinsih", "Ç", _
+            "koocukchmmmmmm", "ç", "yuumeeeseeeee", "é"}
+        For i As Integer = 0 To isaretler.Length - 1 Step 2
+            ad = ad.Replace(isaretler(i), isaretler(i + 1))
+        Next
+        Return StrConv(ad, VbStrConv.Lowercase)
+    End Function
+
 End Class
