@@ -295,4 +295,44 @@ Partial Public Class Form1
         Return StrConv(ad, VbStrConv.Lowercase)
     End Function
 
+    ''' <summary>
+    ''' Captions the meaning box with the searched word, as Add captions its confirmation.
+    ''' </summary>
+    Private Sub GrupIsmi()
+        GroupBox1.Text = eklenti.Text.Trim.ToUpper & " :"
+    End Sub
+
+    ''' <summary>
+    ''' Keeps each searched word once in Recent Searches.
+    ''' </summary>
+    Private Sub AraEkleri()
+        If Not Digerleri.Items.Contains(eklenti.Text.Trim) Then
+            Digerleri.Items.Add(eklenti.Text.Trim)
+        End If
+    End Sub
+
+    Private Sub Digerleri_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digerleri.SelectedIndexChanged
+        ' Clear History also changes the index, to -1, and that is no word to search.
+        If Digerleri.SelectedIndex >= 0 Then
+            eklenti.Text = Digerleri.SelectedItem
+            Ara_Dugmesi.PerformClick()
+        End If
+    End Sub
+
+    Private Sub MenuItem8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
+        Digerleri.Items.Clear()
+    End Sub
+
+    Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
+        eklenti.Text = ListBox1.SelectedItem
+        Ara_Dugmesi.PerformClick()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        eklenti.Text = ""
+        Oku.Text = ""
+        OrnekYaz.Text = ""
+        eklenti.Focus()
+    End Sub
+
 End Class
