@@ -331,4 +331,30 @@ Partial Public Class Form1
 
     '------------------------------------------------------------------------------------------------
 
+    ''' <summary>
+    ''' Hides every panel, before the caller shows the one it needs.
+    ''' </summary>
+    Private Sub Panler()
+        Panel1.Visible = False
+        Panel2.Visible = False
+        Panel3.Visible = False
+        Panel4.Visible = False
+        Panel5.Visible = False
+        Panel6.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Back to the search panel, with the buttons that Add and Edit disable enabled again.
+    ''' </summary>
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Panler()
+        Panel1.Visible = True
+        EdResti()
+        Button12.Enabled = True
+        Button9.Enabled = True
+        Button10.Enabled = True
+        Me.Text = "RenbeRio Dictionary"
+        eklenti.Focus()
+    End Sub
+
 End Class

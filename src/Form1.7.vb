@@ -436,4 +436,104 @@ Partial Public Class Form1
         Button11.PerformClick()
 
     End Sub
+
+    ''' <summary>
+    ''' Add: the add panel for a logged in session, else the login.
+    ''' </summary>
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        If Microsoft.Win32.Registry.GetValue("HKEY_CLASSES_ROOT\CLSID\{AA830B48-698B-4dbc-AC04-F2B7DF9CBA1E}", "AddEdit", "") = "Ok" Then
+            Panler()
+            ekBos()
+            YaziSekilleri()
+            Panel2.Visible = True
+            Button12.Enabled = False
+            Button9.Enabled = False
+            Button10.Enabled = False
+            Me.Text = "RenbeRio Dictionary Add New"
+            TextBox1.Focus()
+        Else
+            Button8_Click(sender, e)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Login: with no password set, Password opens to set one; the add login panel shows.
+    ''' </summary>
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        YokMuysaDol()
+        Panler()
+        Panel5.Visible = True
+        User.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Edit: the edit panel for a logged in session, else the edit login.
+    ''' </summary>
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        If Microsoft.Win32.Registry.GetValue("HKEY_CLASSES_ROOT\CLSID\{AA830B48-698B-4dbc-AC04-F2B7DF9CBA1E}", "AddEdit", "") = "Ok" Then
+            Panler()
+            EdResti()
+            Panel4.Visible = True
+            Button9.Enabled = False
+        Else
+            YokMuysaDol()
+            Panler()
+            Panel6.Visible = True
+            Kulanici.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The edit login's OK: checks Kulanici and Sifresi as Pasorusu_Click checks User and Pass,
+    ''' with the same failed-attempt count, and opens the edit panel.
+    ''' </summary>
+    Private Sub EditGrisi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditGrisi.Click
+        On Error Resume Next
+        Dim keyUser As Microsoft.Win32.RegistryKey
+        keyUser = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{ECB444C0-E9A1-4c7c-9B3C-64C6D16C0708}")
+        If keyUser Is Nothing Then
+            Exit Sub
+        End If
+        If Kulanici.Text = keyUser.GetValue("MicSoad") AndAlso Sifresi.Text = keyUser.GetValue("MicSoPs") Then
+            MsgBox(keyUser.GetValue("MicSoad") & " loged in Successfully !" & vbCrLf & "You can add and edit now")
+            Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CLSID\{AA830B48-698B-4dbc-AC04-F2B7DF9CBA1E}").SetValue("AddEdit", "Ok")
+            Call DugmelerACkapa()
+            Button9_Click(sender, e)
+        Else
+            Saykackere = Saykackere + 1
+            If Kulanici.Text = keyUser.GetValue("MicSoad") Then
+                MsgBox("Password not found.  Please try again", 48, Me.Text)
+            Else
+                MsgBox("User Name not found.  Please try again", 48, Me.Text)
+            End If
+            If Saykackere >= 4 Then
+                MsgBox("Too many failed login attempts", 48, Me.Text)
+                Button11.PerformClick()
+            End If
+        End If
+        keyUser.Close()
+    End Sub
+
+    ''' <summary>
+    ''' After a login: Logout takes Login's place on the bottom row.
+    ''' </summary>
+    Private Sub DugmelerACkapa()
+        Button8.Visible = False
+        Button19.Location = Button8.Location
+        Button19.Visible = True
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CLSID\{AA830B48-698B-4dbc-AC04-F2B7DF9CBA1E}").DeleteValue("AddEdit", False)
+        Button19.Visible = False
+        Button8.Visible = True
+        Button11.PerformClick()
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        On Error Resume Next
+        Dim sifre As New Password
+        sifre.Show()
+    End Sub
+
 End Class
