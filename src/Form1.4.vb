@@ -124,7 +124,7 @@ Partial Public Class Form1
             Dim sure As System.Xml.XmlNodeList
             ' Only direct children of the root element are matched. If the encoded name is empty,
             ' the query ends in "/" and is not valid XPath. It throws, and nothing is deleted.
-            sure = doc.SelectNodes("/YesTelvirixProSoftware/" & textim)
+            sure = doc.SelectNodes("/YesRenbeRioSoftware/" & textim)
 
             For Each xn As XmlNode In sure
 
@@ -228,7 +228,7 @@ Partial Public Class Form1
 
                 ' The path is rebuilt from the same encoded name that the loop query used. Each
                 ' pass therefore selects the first remaining element with that name.
-                Dim xpath As String = "/YesTelvirixProSoftware/" & textim
+                Dim xpath As String = "/YesRenbeRioSoftware/" & textim
 
                 Dim xpath2 As XmlNode = doc.SelectSingleNode(xpath)
 
