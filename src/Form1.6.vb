@@ -154,8 +154,9 @@ Partial Public Class Form1
         eklenti.Text = ""
         eklenti.Text = EditYapilcak.SelectedItem
         ' The search runs before Oku and OrnekYaz are copied, so the edit boxes take what that
-        ' click left in them. Asterisks are dropped from the example sentence.
-        Ara_Dugmesi.PerformClick()
+        ' click left in them. Asterisks are dropped from the example sentence. The search panel
+        ' is hidden here, and PerformClick does nothing on a hidden button, so the handler is called.
+        Ara_Dugmesi_Click(sender, e)
 
         ' SilinAdi holds the name the delete button acts on, and it is empty until an entry is
         ' picked here.
