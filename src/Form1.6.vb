@@ -358,4 +358,58 @@ Partial Public Class Form1
         eklenti.Focus()
     End Sub
 
+    ''' <summary>
+    ''' Font Color on the meaning box's menu (MenuItem36) and on the example box's (MenuItem7).
+    ''' </summary>
+    Private Sub MenuItem36_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem36.Click, MenuItem7.Click
+        Dim kutu As RichTextBox = IIf(sender Is MenuItem36, Oku, OrnekYaz)
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            kutu.ForeColor = ColorDialog1.Color
+        End If
+    End Sub
+
+    Private Sub MenuItem39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem39.Click, MenuItem6.Click
+        Dim kutu As RichTextBox = IIf(sender Is MenuItem39, Oku, OrnekYaz)
+        If FontDialog1.ShowDialog() = DialogResult.OK Then
+            kutu.Font = FontDialog1.Font
+        End If
+    End Sub
+
+    Private Sub MenuItem3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem3.Click, MenuItem35.Click
+        Dim kutu As RichTextBox = IIf(sender Is MenuItem3, Oku, OrnekYaz)
+        kutu.Copy()
+    End Sub
+
+    ''' <summary>
+    ''' Zoom (1) Regular and (2) Large on the meaning box; the chosen one is ticked.
+    ''' </summary>
+    Private Sub MenuItem4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem4.Click, MenuItem5.Click
+        Oku.ZoomFactor = IIf(sender Is MenuItem4, 1, 2)
+        MenuItem4.Checked = sender Is MenuItem4
+        MenuItem5.Checked = sender Is MenuItem5
+    End Sub
+
+    Private Sub MenuItem23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem23.Click, MenuItem24.Click
+        OrnekYaz.ZoomFactor = IIf(sender Is MenuItem23, 1, 2)
+        MenuItem23.Checked = sender Is MenuItem23
+        MenuItem24.Checked = sender Is MenuItem24
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        MsgBox("There are " & ListBox1.Items.Count & " words in your dictionary.")
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        MsgBox("Search : write a word in the box and click Search, or double click a word in the list." & vbCrLf & _
+               "Add : click Add, write the word, its meaning and a sentence with it, and click Add." & vbCrLf & _
+               "Edit : click Edit and choose a word on the left, then Save your changes or Delete the word." & vbCrLf & _
+               "When a password is set, Add and Edit ask you to login first." & vbCrLf & _
+               "Save : saves the meaning of the searched word on your desktop." & vbCrLf & _
+               "Password Setup : choose to add and edit with or without a password.")
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Me.Close()
+    End Sub
+
 End Class
