@@ -7,6 +7,15 @@ Module GirisTestleri
         Return Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{ECB444C0-E9A1-4c7c-9B3C-64C6D16C0708}")
     End Function
 
+    ''' <summary>Sets a password and logs in to add with it.</summary>
+    Private Sub SifreliGiris(ByVal f As Form1)
+        SifreKoy(f, "ali", "gizli")
+        f.User.Text = "ali"
+        f.Pass.Text = "gizli"
+        Cevapla("OK")
+        f.Pasorusu.PerformClick()
+    End Sub
+
     Sub Sifre_koyup_yanlis_sonra_dogru_sifreyle_ekler()
         Dim f = Meyveler()
         SifreKoy(f, "ali", "gizli")
@@ -63,11 +72,7 @@ Module GirisTestleri
 
     Sub Cikis_girisi_bitirir_ve_giris_yeniden_sorar()
         Dim f = Meyveler()
-        SifreKoy(f, "ali", "gizli")
-        f.User.Text = "ali"
-        f.Pass.Text = "gizli"
-        Cevapla("OK")
-        f.Pasorusu.PerformClick()
+        SifreliGiris(f)
         f.Button19.PerformClick()
         Bekle(f.Panel1.Visible AndAlso f.Button12.Enabled, "back at the search panel")
         Bekle(f.Button8.Visible AndAlso Not f.Button19.Visible, "Login shows again")
@@ -80,11 +85,7 @@ Module GirisTestleri
 
     Sub Yeni_calistirma_sifreyi_yeniden_sorar_sifresiz_sormaz()
         Dim f = Meyveler()
-        SifreKoy(f, "ali", "gizli")
-        f.User.Text = "ali"
-        f.Pass.Text = "gizli"
-        Cevapla("OK")
-        f.Pasorusu.PerformClick()
+        SifreliGiris(f)
         f.Close()
         Dim g = Goster()
         g.Button12.PerformClick()
