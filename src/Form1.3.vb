@@ -265,7 +265,7 @@ Partial Public Class Form1
             ListBox1.Items.Add(kelime)
             EditYapilcak.Items.Add(kelime)
         Next
-        If Not Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{ECB444C0-E9A1-4c7c-9B3C-64C6D16C0708}") Is Nothing Then
+        If Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{ECB444C0-E9A1-4c7c-9B3C-64C6D16C0708}") IsNot Nothing Then
             Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CLSID\{AA830B48-698B-4dbc-AC04-F2B7DF9CBA1E}").DeleteValue("AddEdit", False)
         End If
     End Sub
@@ -312,11 +312,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Digerleri_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digerleri.SelectedIndexChanged
-        ' Clear History also changes the index, to -1, and that is no word to search.
-        If Digerleri.SelectedIndex >= 0 Then
-            eklenti.Text = Digerleri.SelectedItem
-            Ara_Dugmesi.PerformClick()
-        End If
+        eklenti.Text = Digerleri.SelectedItem
+        Ara_Dugmesi.PerformClick()
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
