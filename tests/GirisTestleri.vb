@@ -115,6 +115,8 @@ Module GirisTestleri
         f.EditGrisi.PerformClick()
         Bekle(f.Panel4.Visible AndAlso Not f.Button9.Enabled, "the edit panel opens")
         Bekle(f.Button19.Visible, "Logout shows")
+        f.Button16.PerformClick()
+        Esit(1, Application.OpenForms.OfType(Of Password)().Count(), "Password Setup on the edit panel opens Password")
     End Sub
 
 End Module
