@@ -18,7 +18,7 @@ Partial Public Class Form1
     ''' Whitespace-only input shows a prompt. Otherwise the word is encoded into an element name,
     ''' looked up in the XML file at path, and the entry's first child is shown as the meaning and
     ''' its second child as the example. Any exception, such as a missing file, a bad expression or
-    ''' a short entry, ends the handler through the empty Catch with no message.
+    ''' a short entry, ends the handler in the Catch, which shows the error as the result.
     ''' </summary>
     Private Sub Ara_Dugmesi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ara_Dugmesi.Click
 
@@ -129,7 +129,7 @@ Partial Public Class Form1
             kelime = kelime.Replace("é", "yuumeeeseeeee")
 
             ' The whole file is read from disk on every search. path must hold a readable file
-            ' before the first click, or Load throws and nothing is shown.
+            ' before the first click, or Load throws and the Catch shows why.
             Dim xmldoc As New XmlDocument
             xmldoc.Load(path)
             Dim xmlnode As XmlNodeList
@@ -245,7 +245,10 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
-
+            ' The error is shown in place of the last result, as a not-found message is.
+            GrupIsmi()
+            Oku.Text = ex.Message
+            OrnekYaz.Text = ""
         End Try
     End Sub
 

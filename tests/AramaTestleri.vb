@@ -27,6 +27,9 @@ Module AramaTestleri
         Esit(2.0F, f.Oku.ZoomFactor, "the prompt is enlarged")
         Ara(f, "apple")
         Esit(1.0F, f.Oku.ZoomFactor, "results are not")
+        Ara(f, "x^2")
+        Bekle(f.Oku.Text <> "" AndAlso f.Oku.Text <> "A Red Fruit" AndAlso f.OrnekYaz.Text = "", "a word the search cannot look up shows its error: " & f.Oku.Text)
+        Esit("X^2 :", f.GroupBox1.Text, "caption")
     End Sub
 
     Sub Listeden_cift_tik_ve_komsu_baglantilar()
