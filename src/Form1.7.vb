@@ -272,6 +272,10 @@ Partial Public Class Form1
             alt2 = vbCrLf & "Used In Example Sentence :" & vbCrLf & OrnekYaz.Text
             kes = alt1 & alt2 & kopyayapistir
             Dim add As New System.IO.StreamWriter(fileName)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description, eklenti.Text.ToUpper & " is not saved !", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+                Exit Sub
+            End If
             If eklenti.Text.Length >= 1 Then
                 add.WriteLine(kes)
                 add.Close()

@@ -71,6 +71,13 @@ Module AramaTestleri
         f.Button10.PerformClick()
         Dim yazi = File.ReadAllText(Path.Combine(masaustu, "MeaningOf_apple.txt"))
         Bekle(yazi.Contains("A Red Fruit") AndAlso yazi.Contains("* An Apple A Day"), "meaning and example saved: " & yazi)
+        f = Ac(Kayit("andayirimbirazeor", "either", "tea and/or coffee"))
+        f.ListBox1.SelectedItem = "and/or"
+        Olay(f.ListBox1, "OnDoubleClick", EventArgs.Empty)
+        Cevapla("OK")
+        f.Button10.PerformClick()
+        Bekle(Mesajlar.Last().StartsWith("AND/OR is not saved"), "a name that cannot be a file name is not reported saved: " & Mesajlar.Last())
+        Esit(1, Directory.GetFiles(masaustu).Length, "nothing more written")
     End Sub
 
 End Module
