@@ -36,8 +36,8 @@ Partial Public Class Form1
 
                 Dim writingstyle, SilAdi, araboyyle, yaziyotherstyle As String
                 SilAdi = SilinAdi.Text.TrimStart.TrimEnd.Trim.ToLower.Replace("  ", " ")
-                SilAdi = SilinAdi.Text.Trim.ToLower.Replace(vbLf, " ")
-                SilAdi = SilinAdi.Text.Trim.ToLower.Replace(vbCr, " ")
+                SilAdi = SilAdi.Replace(vbLf, " ")
+                SilAdi = SilAdi.Replace(vbCr, " ")
                 yaziyotherstyle = "boslukverbir"
                 writingstyle = yaziyotherstyle
                 SilAdi = SilAdi.Replace(" ", "boslukverbir")
