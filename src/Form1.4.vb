@@ -12,7 +12,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' Deletes the entry named in SilinAdi from the data file and from the three lists. The name is
     ''' encoded into the element name it is stored under, then decoded again to find the matching
-    ''' list text. Any exception ends the whole run, so steps after the failing one do not happen.
+    ''' list text. Any exception ends the whole run and goes on to the caller, so steps after the
+    ''' failing one do not happen.
     ''' </summary>
     Private Sub Bulunanbu()
         Try
@@ -260,7 +261,7 @@ Partial Public Class Form1
             Next
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 

@@ -311,6 +311,10 @@ Partial Public Class Form1
         Select Case VbButton
             Case DialogResult.Yes
                 Bulunanbu()
+                If Err.Number <> 0 Then
+                    MessageBox.Show(Err.Description, I.Trim.ToUpper & " is not deleted !", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+                    Exit Sub
+                End If
 
                 MessageBox.Show(I.Trim.ToUpper & " deleted from Renberio Dictionary." & vbCrLf & _
                                 Subject & vbCrLf & vbCrLf & _
