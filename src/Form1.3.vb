@@ -41,7 +41,8 @@ Partial Public Class Form1
             Oku.ZoomFactor = 1
             ' Called only for non-empty input, after the prompt path has exited.
             AraEkleri()
-            Dim kelime As String = eklenti.Text.Trim.ToLower
+            ' A run of spaces becomes one space, as the word is stored.
+            Dim kelime As String = Kisalt.CeviriYap(eklenti.Text.Trim.ToLower)
             Dim boslukyap As String = "boslukverbir"
             Dim bosluktemizle As String = boslukyap
             ' An element name cannot contain a space, so each space becomes a letters-only token.

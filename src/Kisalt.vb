@@ -1,5 +1,6 @@
 ''' <summary>
-''' Shortens the meaning and example texts that search, Add and the edit save store and show.
+''' Shortens the meaning and example texts that search, Add and the edit save store and show, and
+''' the word that search looks up.
 ''' </summary>
 Module Kisalt
 
