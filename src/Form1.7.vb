@@ -235,6 +235,8 @@ Partial Public Class Form1
                 Me.Text = "Successfully Edited"
                 Button9.Enabled = False
             End If
+        Catch ex As Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
+            MsgBox(ex.Message)
         Catch ex As Exception
 
             Dim xar As String = "RenbeRio Dictionary Doesn't except this kind of Entry " & vbCrLf & "please check your characters end re-enter" & vbCrLf & "if there is any problem please let us know"
