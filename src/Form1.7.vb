@@ -404,7 +404,7 @@ Partial Public Class Form1
 
             Exit Sub
         Else
-
+            keyUser.Close()
             Exit Sub
 
         End If
