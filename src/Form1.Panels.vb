@@ -232,14 +232,6 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        If SilinAdi.Text.Length = 0 Then
-            MessageBox.Show("To Delete Something From Your Dictionary" & vbCrLf & _
-                            "First You Have To Select A Word From List" & vbCrLf & _
-                            "Of Word On Your Left. Then You Can Delete.", "Delete What ?", MessageBoxButtons.OK, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
-
-            Exit Sub
-        End If
-
         Dim VbButton As DialogResult
         Dim I, SSentence, Subject As String
 

@@ -10,24 +10,20 @@ Partial Public Class Form1
         Try
 
 
-            If SilinAdi.Text.Trim.TrimEnd.TrimStart = "" Then
+            If SilinAdi.Text.Trim = "" Then
 
                 MsgBox("To Edit A Word First" & vbCrLf & "You Have To Select A Word" & vbCrLf & "From List On Your Left")
 
-            ElseIf SilinAdi.Text.Trim.TrimEnd.TrimStart = "  " Then
+            ElseIf TextBox5.Text.Trim = "" Then
 
-                MsgBox("To Edit A Word First" & vbCrLf & "You Have To Select A Word" & vbCrLf & "From List On Your Left")
-
-            ElseIf TextBox5.Text.Trim.TrimEnd.TrimStart = "" Then
-
-                MsgBox("You have to write meaning of" & vbCrLf & SilinAdi.Text.Trim.TrimEnd.TrimStart.ToUpper & " to second box.")
+                MsgBox("You have to write meaning of" & vbCrLf & SilinAdi.Text.Trim.ToUpper & " to second box.")
                 TextBox5.Text = ""
                 TextBox5.BackColor = Color.LightYellow
                 TextBox5.Focus()
 
-            ElseIf TextBox6.Text.Trim.TrimEnd.TrimStart = "" Then
+            ElseIf TextBox6.Text.Trim = "" Then
 
-                MsgBox("You have to write a sentence with" & vbCrLf & SilinAdi.Text.Trim.TrimEnd.TrimStart.ToUpper & " , in it to thirth box.")
+                MsgBox("You have to write a sentence with" & vbCrLf & SilinAdi.Text.Trim.ToUpper & " , in it to thirth box.")
                 TextBox6.Text = ""
                 TextBox6.BackColor = Color.LightYellow
                 TextBox6.Focus()
@@ -35,7 +31,7 @@ Partial Public Class Form1
             Else
 
                 Dim writingstyle, SilAdi, araboyyle, yaziyotherstyle As String
-                SilAdi = SilinAdi.Text.TrimStart.TrimEnd.Trim.ToLower.Replace("  ", " ")
+                SilAdi = SilinAdi.Text.Trim.ToLower.Replace("  ", " ")
                 SilAdi = SilAdi.Replace(vbLf, " ")
                 SilAdi = SilAdi.Replace(vbCr, " ")
                 yaziyotherstyle = "boslukverbir"
@@ -130,7 +126,7 @@ Partial Public Class Form1
                 xmlNew = xmlXML.CreateElement("agsmeans".ToLower)
                 araxinnen = TextBox5.Text.Trim.ToLower.Replace("  ", " ")
                 araxinnen = TextBox5.Text.Replace(vbCr, " ")
-                araxinnen = Kisalt.CeviriYap(TextBox5.Text).TrimStart.TrimEnd.Replace(vbLf, " ")
+                araxinnen = Kisalt.CeviriYap(TextBox5.Text).Trim.Replace(vbLf, " ")
                 xmlNew.InnerText = araxinnen
                 xmlEkle.AppendChild(xmlNew)
 
@@ -139,7 +135,7 @@ Partial Public Class Form1
                 Dim cummle As String
                 cummle = TextBox6.Text.Trim.ToLower.Replace("  ", " ")
                 cummle = TextBox6.Text.Trim.ToLower.Replace(vbCr, " ")
-                cummle = Kisalt.CeviriYap("* " & TextBox6.Text).TrimStart.TrimEnd.Replace(vbLf, " ")
+                cummle = Kisalt.CeviriYap("* " & TextBox6.Text).Trim.Replace(vbLf, " ")
                 xmlNew.InnerText = cummle
                 xmlEkle.AppendChild(xmlNew)
 
@@ -253,13 +249,13 @@ Partial Public Class Form1
 
 
         On Error Resume Next
-        If eklenti.Text.Trim.TrimStart.TrimEnd.Length = 0 Then
+        If eklenti.Text.Trim.Length = 0 Then
             MessageBox.Show("You didn't select any word to save." & vbCrLf & "To start saving first you have to" & vbCrLf & "select a word from list on your left." & vbCrLf & "( Double click on selected word !)", "You Didn't Select Any Word To Save", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
             Exit Sub
         ElseIf ListBox1.SelectedItem = "" Then
             MessageBox.Show("You didn't select any word to save." & vbCrLf & "To start saving first you have to" & vbCrLf & "select a word from list on your left." & vbCrLf & "( Double click on selected word !)", "You Didn't Select Any Word To Save", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
             Exit Sub
-        ElseIf Not ListBox1.SelectedItem = eklenti.Text.Trim.TrimStart.TrimEnd Then
+        ElseIf Not ListBox1.SelectedItem = eklenti.Text.Trim Then
             MessageBox.Show("You didn't select any word to save." & vbCrLf & "To start saving first you have to" & vbCrLf & "select a word from list on your left." & vbCrLf & "( Double click on selected word !)", "You Didn't Select Any Word To Save", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
             eklenti.Text = ""
             Exit Sub

@@ -26,7 +26,7 @@ Partial Public Class Form1
         zONKLAT()
         Try
             ' Trim already strips both ends, so input made only of spaces counts as empty.
-            If eklenti.Text.Trim.TrimStart().TrimEnd() = "" Then
+            If eklenti.Text.Trim = "" Then
                 ' The prompt is shown enlarged. The zoom is set back to 1 before any result is
                 ' written, so results never keep this size.
                 Oku.ZoomFactor = 2
@@ -141,7 +141,7 @@ Partial Public Class Form1
             If xmlnode.Count = 0 Then
                 GrupIsmi()
                 ' The message uses the text as typed, not the encoded name.
-                Dim A1 As String = StrConv(eklenti.Text.Trim.TrimStart().TrimEnd(), VbStrConv.ProperCase)
+                Dim A1 As String = StrConv(eklenti.Text.Trim, VbStrConv.ProperCase)
                 Dim text1 As String = "Unfortunately " & A1 & " can't be found in RenbeRio Dictionary. If You know the meaning please click the add button to add."
                 ' ProperCase runs on the whole sentence, so every word is capitalized, including
                 ' the searched word.
