@@ -110,8 +110,6 @@ Partial Public Class Form1
                 Dim xmlXML As New Xml.XmlDocument
                 xmlXML.Load(path)
                 Dim xmlSAX As Xml.XmlElement
-                Dim xmlDST As Xml.XmlNodeList
-                xmlDST = xmlXML.SelectNodes("/YesRenbeRioSoftware/" & SilAdi)
                 Dim xmlRoot As Xml.XmlElement = xmlXML.DocumentElement
                 Dim xmlQuery As String = "/YesRenbeRioSoftware/" & SilAdi
                 Dim xmlNode As Xml.XmlNode = xmlXML.SelectSingleNode(xmlQuery)
@@ -123,18 +121,14 @@ Partial Public Class Form1
 
                 xmlEkle = xmlXML.CreateElement(SilAdi.Replace("boslukverbirboslukverbir", "boslukverbir"))
                 Dim araxinnen As String
-                xmlNew = xmlXML.CreateElement("agsmeans".ToLower)
-                araxinnen = TextBox5.Text.Trim.ToLower.Replace("  ", " ")
-                araxinnen = TextBox5.Text.Replace(vbCr, " ")
+                xmlNew = xmlXML.CreateElement("agsmeans")
                 araxinnen = Kisalt.CeviriYap(TextBox5.Text).Trim.Replace(vbLf, " ")
                 xmlNew.InnerText = araxinnen
                 xmlEkle.AppendChild(xmlNew)
 
-                xmlNew = xmlXML.CreateElement("agsornek".ToLower)
+                xmlNew = xmlXML.CreateElement("agsornek")
 
                 Dim cummle As String
-                cummle = TextBox6.Text.Trim.ToLower.Replace("  ", " ")
-                cummle = TextBox6.Text.Trim.ToLower.Replace(vbCr, " ")
                 cummle = Kisalt.CeviriYap("* " & TextBox6.Text).Trim.Replace(vbLf, " ")
                 xmlNew.InnerText = cummle
                 xmlEkle.AppendChild(xmlNew)
