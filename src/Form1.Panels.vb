@@ -14,9 +14,9 @@ Partial Public Class Form1
         Else
             Label4.Visible = True
         End If
-        ' The 35 limit matches the count shown in Label4. At 35 characters or more the text turns
-        ' bold dark blue, and below it returns to regular black.
-        If TextBox1.Text.Length >= 35 Then
+        ' The box's MaxLength is the maximum shown in Label4. At that length the text turns bold
+        ' dark blue, and below it returns to regular black.
+        If TextBox1.Text.Length >= TextBox1.MaxLength Then
             TextBox1.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Bold)
             TextBox1.ForeColor = Color.DarkBlue
             ' When the text changes, assigning it raises TextChanged again from inside this
@@ -34,7 +34,7 @@ Partial Public Class Form1
             TextBox1.SelectionLength = 0
             TextBox1.SelectionStart = Len(TextBox1.Text)
         End If
-        Label4.Text = "Your new word entry has " & TextBox1.Text.Length & " characters of maximum 35."
+        Label4.Text = "Your new word entry has " & TextBox1.Text.Length & " characters of maximum " & TextBox1.MaxLength & "."
     End Sub
 
     'KONTROL

@@ -336,12 +336,12 @@ Partial Public Class Form1
                 Else
 
                     Saykackere = Saykackere + 1
-                    MsgBox("Password not found.  Please try again", 48, Me.Text)
+                    MsgBox("Password not found.  Please try again", MsgBoxStyle.Exclamation, Me.Text)
                     keyUser.Close()
                     keyUser = Nothing
                     If Saykackere >= 4 Then
 
-                        MsgBox("Too many failed login attempts", 48, Me.Text)
+                        MsgBox("Too many failed login attempts", MsgBoxStyle.Exclamation, Me.Text)
                         Button11.PerformClick()
                         Me.Refresh()
                         keyUser.Close()
@@ -357,12 +357,12 @@ Partial Public Class Form1
             Else
 
                 Saykackere = Saykackere + 1
-                MsgBox("User Name not found.  Please try again", 48, Me.Text)
+                MsgBox("User Name not found.  Please try again", MsgBoxStyle.Exclamation, Me.Text)
                 keyUser.Close()
                 keyUser = Nothing
                 If Saykackere >= 4 Then
 
-                    MsgBox("Too many failed login attempts", 48, Me.Text)
+                    MsgBox("Too many failed login attempts", MsgBoxStyle.Exclamation, Me.Text)
                     Button11.PerformClick()
                     Me.Refresh()
                     keyUser.Close()
@@ -498,12 +498,12 @@ Partial Public Class Form1
         Else
             Saykackere = Saykackere + 1
             If Kulanici.Text = keyUser.GetValue("MicSoad") Then
-                MsgBox("Password not found.  Please try again", 48, Me.Text)
+                MsgBox("Password not found.  Please try again", MsgBoxStyle.Exclamation, Me.Text)
             Else
-                MsgBox("User Name not found.  Please try again", 48, Me.Text)
+                MsgBox("User Name not found.  Please try again", MsgBoxStyle.Exclamation, Me.Text)
             End If
             If Saykackere >= 4 Then
-                MsgBox("Too many failed login attempts", 48, Me.Text)
+                MsgBox("Too many failed login attempts", MsgBoxStyle.Exclamation, Me.Text)
                 Button11.PerformClick()
             End If
         End If
