@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' list text. Any exception ends the whole run and goes on to the caller, so steps after the
     ''' failing one do not happen.
     ''' </summary>
-    Private Sub Bulunanbu()
+    Private Sub KelimeyiSil()
         Try
 
             ' The name is trimmed and lowercased before encoding, so "Elma " and "elma" give the

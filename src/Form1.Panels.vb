@@ -39,7 +39,7 @@ Partial Public Class Form1
 
     'KONTROL
     '-------------------------------------------------------------------
-    Private Sub zONKLAT()
+    Private Sub KomsulariGoster()
         On Error Resume Next
 
         Dim p As String
@@ -302,7 +302,7 @@ Partial Public Class Form1
 
         Select Case VbButton
             Case DialogResult.Yes
-                Bulunanbu()
+                KelimeyiSil()
                 If Err.Number <> 0 Then
                     MessageBox.Show(Err.Description, I.Trim.ToUpper & " is not deleted !", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
                     Exit Sub

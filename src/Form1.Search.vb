@@ -23,7 +23,7 @@ Partial Public Class Form1
     Private Sub Ara_Dugmesi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ara_Dugmesi.Click
 
         ' This runs before the empty check, so it runs on every click, including empty ones.
-        zONKLAT()
+        KomsulariGoster()
         Try
             ' Trim already strips both ends, so input made only of spaces counts as empty.
             If eklenti.Text.Trim = "" Then
