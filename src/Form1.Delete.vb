@@ -247,8 +247,8 @@ Partial Public Class Form1
 
                 ' Items.Remove matches by string equality and removes only the first equal item. A
                 ' list item with different casing stays, and a missing item is ignored.
-                eklenti.Items.Remove(linuxuzun)
-                eklenti.Refresh()
+                Ara_Kutusu.Items.Remove(linuxuzun)
+                Ara_Kutusu.Refresh()
 
                 ' The same text is removed from the other two lists, and they are repainted so the
                 ' deletion shows at once.

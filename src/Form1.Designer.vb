@@ -14,7 +14,7 @@ Partial Public Class Form1
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form1))
-        Me.eklenti = New System.Windows.Forms.ComboBox
+        Me.Ara_Kutusu = New System.Windows.Forms.ComboBox
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.yaz3 = New System.Windows.Forms.LinkLabel
         Me.yaz4 = New System.Windows.Forms.LinkLabel
@@ -67,15 +67,15 @@ Partial Public Class Form1
         Me.Button1 = New System.Windows.Forms.Button
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.EkCerkezleri = New System.Windows.Forms.RichTextBox
-        Me.CerkezUstu = New System.Windows.Forms.RichTextBox
+        Me.OnayAyrintilari = New System.Windows.Forms.RichTextBox
+        Me.OnayBasligi = New System.Windows.Forms.RichTextBox
         Me.reEntery = New System.Windows.Forms.Button
         Me.Panel4 = New System.Windows.Forms.Panel
         Me.Button16 = New System.Windows.Forms.Button
         Me.Durum = New System.Windows.Forms.Label
         Me.SilinAdi = New System.Windows.Forms.Label
         Me.EditYapilcak = New System.Windows.Forms.ListBox
-        Me.DleeteYap = New System.Windows.Forms.Button
+        Me.DeleteYap = New System.Windows.Forms.Button
         Me.SaveOlacakbu = New System.Windows.Forms.Button
         Me.Button7 = New System.Windows.Forms.Button
         Me.TextBox6 = New System.Windows.Forms.TextBox
@@ -141,16 +141,16 @@ Partial Public Class Form1
         Me.GroupBox4.SuspendLayout()
         Me.SuspendLayout()
         '
-        'eklenti
+        'Ara_Kutusu
         '
-        Me.eklenti.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
-        Me.eklenti.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.eklenti.ItemHeight = 13
-        Me.eklenti.Location = New System.Drawing.Point(8, 8)
-        Me.eklenti.Name = "eklenti"
-        Me.eklenti.Size = New System.Drawing.Size(352, 21)
-        Me.eklenti.Sorted = True
-        Me.eklenti.TabIndex = 0
+        Me.Ara_Kutusu.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Ara_Kutusu.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Ara_Kutusu.ItemHeight = 13
+        Me.Ara_Kutusu.Location = New System.Drawing.Point(8, 8)
+        Me.Ara_Kutusu.Name = "Ara_Kutusu"
+        Me.Ara_Kutusu.Size = New System.Drawing.Size(352, 21)
+        Me.Ara_Kutusu.Sorted = True
+        Me.Ara_Kutusu.TabIndex = 0
         '
         'Panel1
         '
@@ -169,7 +169,7 @@ Partial Public Class Form1
         Me.Panel1.Controls.Add(Me.ListBox1)
         Me.Panel1.Controls.Add(Me.OrnekYaz)
         Me.Panel1.Controls.Add(Me.Ara_Dugmesi)
-        Me.Panel1.Controls.Add(Me.eklenti)
+        Me.Panel1.Controls.Add(Me.Ara_Kutusu)
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(490, 410)
@@ -626,7 +626,7 @@ Partial Public Class Form1
         'Panel3
         '
         Me.Panel3.Controls.Add(Me.GroupBox2)
-        Me.Panel3.Controls.Add(Me.CerkezUstu)
+        Me.Panel3.Controls.Add(Me.OnayBasligi)
         Me.Panel3.Controls.Add(Me.reEntery)
         Me.Panel3.Location = New System.Drawing.Point(0, 0)
         Me.Panel3.Name = "Panel3"
@@ -636,7 +636,7 @@ Partial Public Class Form1
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.EkCerkezleri)
+        Me.GroupBox2.Controls.Add(Me.OnayAyrintilari)
         Me.GroupBox2.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.GroupBox2.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.GroupBox2.ForeColor = System.Drawing.Color.Red
@@ -647,29 +647,29 @@ Partial Public Class Form1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "RenbeRio Dictionary :"
         '
-        'EkCerkezleri
+        'OnayAyrintilari
         '
-        Me.EkCerkezleri.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.EkCerkezleri.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.EkCerkezleri.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.EkCerkezleri.Location = New System.Drawing.Point(16, 24)
-        Me.EkCerkezleri.Name = "EkCerkezleri"
-        Me.EkCerkezleri.ReadOnly = True
-        Me.EkCerkezleri.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.Vertical
-        Me.EkCerkezleri.Size = New System.Drawing.Size(448, 208)
-        Me.EkCerkezleri.TabIndex = 0
-        Me.EkCerkezleri.Text = "RenbeRio Dictionary Entry Details"
+        Me.OnayAyrintilari.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.OnayAyrintilari.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.OnayAyrintilari.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.OnayAyrintilari.Location = New System.Drawing.Point(16, 24)
+        Me.OnayAyrintilari.Name = "OnayAyrintilari"
+        Me.OnayAyrintilari.ReadOnly = True
+        Me.OnayAyrintilari.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.Vertical
+        Me.OnayAyrintilari.Size = New System.Drawing.Size(448, 208)
+        Me.OnayAyrintilari.TabIndex = 0
+        Me.OnayAyrintilari.Text = "RenbeRio Dictionary Entry Details"
         '
-        'CerkezUstu
+        'OnayBasligi
         '
-        Me.CerkezUstu.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.CerkezUstu.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.CerkezUstu.Location = New System.Drawing.Point(16, 16)
-        Me.CerkezUstu.Name = "CerkezUstu"
-        Me.CerkezUstu.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.Vertical
-        Me.CerkezUstu.Size = New System.Drawing.Size(456, 80)
-        Me.CerkezUstu.TabIndex = 5
-        Me.CerkezUstu.Text = "Conformation for edit or new entry"
+        Me.OnayBasligi.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.OnayBasligi.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.OnayBasligi.Location = New System.Drawing.Point(16, 16)
+        Me.OnayBasligi.Name = "OnayBasligi"
+        Me.OnayBasligi.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.Vertical
+        Me.OnayBasligi.Size = New System.Drawing.Size(456, 80)
+        Me.OnayBasligi.TabIndex = 5
+        Me.OnayBasligi.Text = "Conformation for edit or new entry"
         '
         'reEntery
         '
@@ -687,7 +687,7 @@ Partial Public Class Form1
         Me.Panel4.Controls.Add(Me.Durum)
         Me.Panel4.Controls.Add(Me.SilinAdi)
         Me.Panel4.Controls.Add(Me.EditYapilcak)
-        Me.Panel4.Controls.Add(Me.DleeteYap)
+        Me.Panel4.Controls.Add(Me.DeleteYap)
         Me.Panel4.Controls.Add(Me.SaveOlacakbu)
         Me.Panel4.Controls.Add(Me.Button7)
         Me.Panel4.Controls.Add(Me.TextBox6)
@@ -736,15 +736,15 @@ Partial Public Class Form1
         Me.EditYapilcak.Sorted = True
         Me.EditYapilcak.TabIndex = 7
         '
-        'DleeteYap
+        'DeleteYap
         '
-        Me.DleeteYap.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.DleeteYap.Location = New System.Drawing.Point(288, 368)
-        Me.DleeteYap.Name = "DleeteYap"
-        Me.DleeteYap.Size = New System.Drawing.Size(64, 24)
-        Me.DleeteYap.TabIndex = 6
-        Me.DleeteYap.Text = "&Delete"
-        Me.ToolTip1.SetToolTip(Me.DleeteYap, "Delete This Word ?")
+        Me.DeleteYap.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.DeleteYap.Location = New System.Drawing.Point(288, 368)
+        Me.DeleteYap.Name = "DeleteYap"
+        Me.DeleteYap.Size = New System.Drawing.Size(64, 24)
+        Me.DeleteYap.TabIndex = 6
+        Me.DeleteYap.Text = "&Delete"
+        Me.ToolTip1.SetToolTip(Me.DeleteYap, "Delete This Word ?")
         '
         'SaveOlacakbu
         '

@@ -110,25 +110,25 @@ Partial Public Class Form1
     Private Sub yaz1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles yaz1.LinkClicked
         On Error Resume Next
         ' The link text is searched through the search button, just as if the user had typed it.
-        eklenti.Text = yaz1.Text
+        Ara_Kutusu.Text = yaz1.Text
         Ara_Dugmesi.PerformClick()
     End Sub
 
     Private Sub yaz2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles yaz2.LinkClicked
         On Error Resume Next
-        eklenti.Text = yaz2.Text
+        Ara_Kutusu.Text = yaz2.Text
         Ara_Dugmesi.PerformClick()
     End Sub
 
     Private Sub yaz3_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles yaz3.LinkClicked
         On Error Resume Next
-        eklenti.Text = yaz3.Text
+        Ara_Kutusu.Text = yaz3.Text
         Ara_Dugmesi.PerformClick()
     End Sub
 
     Private Sub yaz4_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles yaz4.LinkClicked
         On Error Resume Next
-        eklenti.Text = yaz4.Text
+        Ara_Kutusu.Text = yaz4.Text
         Ara_Dugmesi.PerformClick()
     End Sub
 
@@ -151,8 +151,8 @@ Partial Public Class Form1
     Private Sub EditYapilcak_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditYapilcak.SelectedIndexChanged
         On Error Resume Next
 
-        eklenti.Text = ""
-        eklenti.Text = EditYapilcak.SelectedItem
+        Ara_Kutusu.Text = ""
+        Ara_Kutusu.Text = EditYapilcak.SelectedItem
         ' The search runs before Oku and OrnekYaz are copied, so the edit boxes take what that
         ' click left in them. Asterisks are dropped from the example sentence. The search panel
         ' is hidden here, and PerformClick does nothing on a hidden button, so the handler is called.
@@ -160,7 +160,7 @@ Partial Public Class Form1
 
         ' SilinAdi holds the name the delete button acts on, and it is empty until an entry is
         ' picked here.
-        SilinAdi.Text = eklenti.Text
+        SilinAdi.Text = Ara_Kutusu.Text
         TextBox5.Text = Oku.Text
         TextBox6.Text = OrnekYaz.Text.Replace("*", "")
 
@@ -220,7 +220,7 @@ Partial Public Class Form1
         MsgBox(sTemp)
     End Sub
 
-    Private Sub DleeteYap_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DleeteYap.Click
+    Private Sub DeleteYap_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteYap.Click
 
         On Error Resume Next
         If SilinAdi.Text = "" Then
@@ -351,7 +351,7 @@ Partial Public Class Form1
         Button9.Enabled = True
         Button10.Enabled = True
         Me.Text = "RenbeRio Dictionary"
-        eklenti.Focus()
+        Ara_Kutusu.Focus()
     End Sub
 
     ''' <summary>

@@ -217,10 +217,10 @@ Partial Public Class Form1
 
                 gnd1 = "Editing details for " & secili & " :" & vbCrLf & vbCrLf & "Meaning : " & ext1 & vbCrLf & vbCrLf & "Using in sentence : " & ext2
                 araboyyle = StrConv(gnd1, vbProperCase)
-                EkCerkezleri.Text = araboyyle
+                OnayAyrintilari.Text = araboyyle
                 umg = secili & " is been edited successfully." & vbCrLf & "You can see the details of your editing below."
                 umgSonuc = StrConv(umg, vbProperCase)
-                CerkezUstu.Text = umgSonuc
+                OnayBasligi.Text = umgSonuc
                 Call eklemeOKylendi()
                 Me.Text = "Successfully Edited"
                 Button9.Enabled = False
@@ -243,36 +243,36 @@ Partial Public Class Form1
 
 
         On Error Resume Next
-        If eklenti.Text.Trim.Length = 0 Then
+        If Ara_Kutusu.Text.Trim.Length = 0 Then
             MessageBox.Show("You didn't select any word to save." & vbCrLf & "To start saving first you have to" & vbCrLf & "select a word from list on your left." & vbCrLf & "( Double click on selected word !)", "You Didn't Select Any Word To Save", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
             Exit Sub
         ElseIf ListBox1.SelectedItem = "" Then
             MessageBox.Show("You didn't select any word to save." & vbCrLf & "To start saving first you have to" & vbCrLf & "select a word from list on your left." & vbCrLf & "( Double click on selected word !)", "You Didn't Select Any Word To Save", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
             Exit Sub
-        ElseIf Not ListBox1.SelectedItem = eklenti.Text.Trim Then
+        ElseIf Not ListBox1.SelectedItem = Ara_Kutusu.Text.Trim Then
             MessageBox.Show("You didn't select any word to save." & vbCrLf & "To start saving first you have to" & vbCrLf & "select a word from list on your left." & vbCrLf & "( Double click on selected word !)", "You Didn't Select Any Word To Save", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
-            eklenti.Text = ""
+            Ara_Kutusu.Text = ""
             Exit Sub
         Else
 
 
-            Dim fileName As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & "MeaningOf_" & eklenti.Text & ".txt"
+            Dim fileName As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & "MeaningOf_" & Ara_Kutusu.Text & ".txt"
 
             Dim alt1, kopyayapistir, alt2, kes As String
             kopyayapistir = vbCrLf & vbCrLf & vbCrLf & vbCrLf & "Saved From RenbeRio Dictionary" & " wordbook.example" & vbCrLf & DateTime.Now
-            alt1 = "Meaning Of " & eklenti.Text & " :" & vbCrLf & Oku.Text & vbCrLf
+            alt1 = "Meaning Of " & Ara_Kutusu.Text & " :" & vbCrLf & Oku.Text & vbCrLf
             alt2 = vbCrLf & "Used In Example Sentence :" & vbCrLf & OrnekYaz.Text
             kes = alt1 & alt2 & kopyayapistir
             Dim add As New System.IO.StreamWriter(fileName)
             If Err.Number <> 0 Then
-                MessageBox.Show(Err.Description, eklenti.Text.ToUpper & " is not saved !", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+                MessageBox.Show(Err.Description, Ara_Kutusu.Text.ToUpper & " is not saved !", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
-            If eklenti.Text.Length >= 1 Then
+            If Ara_Kutusu.Text.Length >= 1 Then
                 add.WriteLine(kes)
                 add.Close()
 
-                Dim answer1 As Windows.Forms.DialogResult = MessageBox.Show((eklenti.Text.ToUpper & " is been saved on your desktop." & vbCrLf & vbCrLf & "Would You Like to See The Saved File Now ?"), ((eklenti.Text.ToUpper & " is been saved !")), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                Dim answer1 As Windows.Forms.DialogResult = MessageBox.Show((Ara_Kutusu.Text.ToUpper & " is been saved on your desktop." & vbCrLf & vbCrLf & "Would You Like to See The Saved File Now ?"), ((Ara_Kutusu.Text.ToUpper & " is been saved !")), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Select Case answer1
 
                     Case System.Windows.Forms.DialogResult.Yes
@@ -313,8 +313,8 @@ Partial Public Class Form1
                     keym.SetValue("AddEdit", "Ok")
                     SifreDurumu.Text = "You're logged to add. Don't Forget! To clean your password after you add your word(s) please don't forget to logout."
                     Durum.Text = "You're logged to edit. Don't Forget! To clean your password after you add your word(s) please don't forget to logout."
-                    CerkezUstu.Text = ""
-                    EkCerkezleri.Text = ""
+                    OnayBasligi.Text = ""
+                    OnayAyrintilari.Text = ""
                     Call DugmelerACkapa()
                     Me.Text = "RenbeRio Dictionary Add New"
                     Call ekBos()

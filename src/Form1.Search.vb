@@ -9,7 +9,7 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents eklenti As System.Windows.Forms.ComboBox
+    Friend WithEvents Ara_Kutusu As System.Windows.Forms.ComboBox
     Friend WithEvents OrnekYaz As System.Windows.Forms.RichTextBox
     Dim path As String
 #Region "ARAMA"
@@ -26,14 +26,14 @@ Partial Public Class Form1
         KomsulariGoster()
         Try
             ' Trim already strips both ends, so input made only of spaces counts as empty.
-            If eklenti.Text.Trim = "" Then
+            If Ara_Kutusu.Text.Trim = "" Then
                 ' The prompt is shown enlarged. The zoom is set back to 1 before any result is
                 ' written, so results never keep this size.
                 Oku.ZoomFactor = 2
                 Oku.Text = "First You Have To write a word to search"
                 OrnekYaz.Text = ""
                 GroupBox1.Text = "RenbeRio Dictionary :"
-                eklenti.Focus()
+                Ara_Kutusu.Focus()
                 Exit Sub
 
             End If
@@ -42,7 +42,7 @@ Partial Public Class Form1
             ' Called only for non-empty input, after the prompt path has exited.
             AraEkleri()
             ' A run of spaces becomes one space, as the word is stored.
-            Dim kelime As String = Kisalt.CeviriYap(eklenti.Text.Trim.ToLower)
+            Dim kelime As String = Kisalt.CeviriYap(Ara_Kutusu.Text.Trim.ToLower)
             Dim boslukyap As String = "boslukverbir"
             Dim bosluktemizle As String = boslukyap
             ' An element name cannot contain a space, so each space becomes a letters-only token.
@@ -141,7 +141,7 @@ Partial Public Class Form1
             If xmlnode.Count = 0 Then
                 GrupIsmi()
                 ' The message uses the text as typed, not the encoded name.
-                Dim A1 As String = StrConv(eklenti.Text.Trim, VbStrConv.ProperCase)
+                Dim A1 As String = StrConv(Ara_Kutusu.Text.Trim, VbStrConv.ProperCase)
                 Dim text1 As String = "Unfortunately " & A1 & " can't be found in RenbeRio Dictionary. If You know the meaning please click the add button to add."
                 ' ProperCase runs on the whole sentence, so every word is capitalized, including
                 ' the searched word.
@@ -191,7 +191,7 @@ Partial Public Class Form1
         xmldoc.Load(path)
         For Each xmlnode1 As XmlNode In xmldoc.DocumentElement.SelectNodes("*")
             Dim kelime As String = KelimeyiCoz(xmlnode1.Name)
-            eklenti.Items.Add(kelime)
+            Ara_Kutusu.Items.Add(kelime)
             ListBox1.Items.Add(kelime)
             EditYapilcak.Items.Add(kelime)
         Next
@@ -229,20 +229,20 @@ Partial Public Class Form1
     ''' Captions the meaning box with the searched word, as Add captions its confirmation.
     ''' </summary>
     Private Sub GrupIsmi()
-        GroupBox1.Text = eklenti.Text.Trim.ToUpper & " :"
+        GroupBox1.Text = Ara_Kutusu.Text.Trim.ToUpper & " :"
     End Sub
 
     ''' <summary>
     ''' Keeps each searched word once in Recent Searches.
     ''' </summary>
     Private Sub AraEkleri()
-        If Not Digerleri.Items.Contains(eklenti.Text.Trim) Then
-            Digerleri.Items.Add(eklenti.Text.Trim)
+        If Not Digerleri.Items.Contains(Ara_Kutusu.Text.Trim) Then
+            Digerleri.Items.Add(Ara_Kutusu.Text.Trim)
         End If
     End Sub
 
     Private Sub Digerleri_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digerleri.SelectedIndexChanged
-        eklenti.Text = Digerleri.SelectedItem
+        Ara_Kutusu.Text = Digerleri.SelectedItem
         Ara_Dugmesi.PerformClick()
     End Sub
 
@@ -251,15 +251,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
-        eklenti.Text = ListBox1.SelectedItem
+        Ara_Kutusu.Text = ListBox1.SelectedItem
         Ara_Dugmesi.PerformClick()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        eklenti.Text = ""
+        Ara_Kutusu.Text = ""
         Oku.Text = ""
         OrnekYaz.Text = ""
-        eklenti.Focus()
+        Ara_Kutusu.Focus()
     End Sub
 
 End Class

@@ -21,9 +21,9 @@ Partial Public Class Form1
     Friend WithEvents Oku As System.Windows.Forms.RichTextBox
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents reEntery As System.Windows.Forms.Button
-    Friend WithEvents CerkezUstu As System.Windows.Forms.RichTextBox
+    Friend WithEvents OnayBasligi As System.Windows.Forms.RichTextBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents EkCerkezleri As System.Windows.Forms.RichTextBox
+    Friend WithEvents OnayAyrintilari As System.Windows.Forms.RichTextBox
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents ErrorVar1 As System.Windows.Forms.PictureBox
     Friend WithEvents ErrorVar2 As System.Windows.Forms.PictureBox
@@ -62,7 +62,7 @@ Partial Public Class Form1
     Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
     Friend WithEvents Button7 As System.Windows.Forms.Button
     Friend WithEvents EditYapilcak As System.Windows.Forms.ListBox
-    Friend WithEvents DleeteYap As System.Windows.Forms.Button
+    Friend WithEvents DeleteYap As System.Windows.Forms.Button
     Friend WithEvents SaveOlacakbu As System.Windows.Forms.Button
     Friend WithEvents SilinAdi As System.Windows.Forms.Label
     Friend WithEvents Button8 As System.Windows.Forms.Button

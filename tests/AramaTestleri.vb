@@ -13,7 +13,7 @@ Module AramaTestleri
         Ara(f, "mp3 player")
         Esit("A Music Box", f.Oku.Text, "a word with a space and a digit")
         f.Button2.PerformClick()
-        Esit("||", f.eklenti.Text & "|" & f.Oku.Text & "|" & f.OrnekYaz.Text, "Clear empties the search box and both result boxes")
+        Esit("||", f.Ara_Kutusu.Text & "|" & f.Oku.Text & "|" & f.OrnekYaz.Text, "Clear empties the search box and both result boxes")
     End Sub
 
     Sub Bulunamayan_ve_bos_arama_mesaj_verir()

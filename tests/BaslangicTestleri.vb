@@ -7,7 +7,7 @@ Module BaslangicTestleri
         Dim f = Ac(Kayit("apple", "a fruit", "an apple"), Kayit("iceboslukverbircream", "a cold sweet", "ice cream in summer"),
                    Kayit("mpucrakkkami", "a sound file", "an mp3 song"))
         Esit("apple|ice cream|mp3", Liste(f.ListBox1), "ListBox1")
-        Esit("apple|ice cream|mp3", Liste(f.eklenti), "eklenti")
+        Esit("apple|ice cream|mp3", Liste(f.Ara_Kutusu), "Ara_Kutusu")
         Esit("apple|ice cream|mp3", Liste(f.EditYapilcak), "EditYapilcak")
         Bekle(f.Panel1.Visible, "the search panel shows")
     End Sub

@@ -20,7 +20,7 @@ Module DuzenlemeTestleri
         f.TextBox6.Text = "apple pie"
         f.SaveOlacakbu.PerformClick()
         Bekle(f.Panel3.Visible, "the confirmation panel")
-        Bekle(f.EkCerkezleri.Text.Contains("A Green Fruit"), "the new texts show: " & f.EkCerkezleri.Text)
+        Bekle(f.OnayAyrintilari.Text.Contains("A Green Fruit"), "the new texts show: " & f.OnayAyrintilari.Text)
         Dim kayit = New XmlDocument()
         kayit.Load(Dosya())
         Esit("a green fruit|* apple pie", kayit.SelectSingleNode("/YesRenbeRioSoftware/apple/agsmeans").InnerText & "|" &
@@ -50,20 +50,20 @@ Module DuzenlemeTestleri
         Dim f = Duzenle()
         Dim once = File.ReadAllText(Dosya())
         Cevapla("OK")
-        f.DleeteYap.PerformClick()
+        f.DeleteYap.PerformClick()
         Bekle(Mesajlar.Last().Contains("Delete What ?"), "no word chosen")
         f.EditYapilcak.SelectedItem = "banana"
         Cevapla("No")
-        f.DleeteYap.PerformClick()
+        f.DeleteYap.PerformClick()
         Esit(once, File.ReadAllText(Dosya()), "No keeps it")
         Cevapla("Yes", "OK")
-        f.DleeteYap.PerformClick()
+        f.DeleteYap.PerformClick()
         Bekle(Mesajlar.Last().Contains("Deleted Successfully"), "deleted")
         Dim kayit = New XmlDocument()
         kayit.Load(Dosya())
         Esit(0, kayit.SelectNodes("/YesRenbeRioSoftware/banana").Count, "gone from the data file")
         Esit(4, kayit.SelectNodes("/YesRenbeRioSoftware/*").Count, "the others stay")
-        For Each kutu In New Object() {f.eklenti, f.ListBox1, f.EditYapilcak}
+        For Each kutu In New Object() {f.Ara_Kutusu, f.ListBox1, f.EditYapilcak}
             Bekle(Not kutu.Items.Contains("banana"), "gone from the lists")
         Next
         Bekle(f.Panel1.Visible, "back at the search panel")

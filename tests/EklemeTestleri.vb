@@ -17,13 +17,13 @@ Module EklemeTestleri
         Ekle(f, "rock & roll 2", "a kind of" & vbCrLf & "music", "we play rock & roll 2 tonight")
         Bekle(f.Panel3.Visible, "the confirmation panel")
         Esit("ROCK & ROLL 2 :", f.GroupBox2.Text, "confirmation caption")
-        Bekle(f.EkCerkezleri.Text.Contains("A Kind Of Music"), "confirmation details: " & f.EkCerkezleri.Text)
+        Bekle(f.OnayAyrintilari.Text.Contains("A Kind Of Music"), "confirmation details: " & f.OnayAyrintilari.Text)
         Dim kayit = New XmlDocument()
         kayit.Load(Dosya())
         Dim ad = "rockboslukverbirveisaretiatbirboslukverbirrollboslukverbirikiraakkami"
         Esit("a kind of music|* we play rock & roll 2 tonight", kayit.SelectSingleNode("/YesRenbeRioSoftware/" & ad & "/agsmeans").InnerText & "|" &
              kayit.SelectSingleNode("/YesRenbeRioSoftware/" & ad & "/agsornek").InnerText, "the entry in the data file")
-        For Each kutu In New Object() {f.eklenti, f.ListBox1, f.EditYapilcak}
+        For Each kutu In New Object() {f.Ara_Kutusu, f.ListBox1, f.EditYapilcak}
             Bekle(kutu.Items.Contains("rock & roll 2"), "listed as typed")
         Next
         f.Button11.PerformClick()

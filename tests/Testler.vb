@@ -149,7 +149,7 @@ Module Testler
     End Sub
 
     Sub Ara(ByVal f As Form1, ByVal kelime As String)
-        f.eklenti.Text = kelime
+        f.Ara_Kutusu.Text = kelime
         f.Ara_Dugmesi.PerformClick()
     End Sub
 
