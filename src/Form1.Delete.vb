@@ -122,12 +122,12 @@ Partial Public Class Form1
             doc.Load(path)
 
 
-            Dim sure As System.Xml.XmlNodeList
+            Dim bulunanlar As System.Xml.XmlNodeList
             ' Only direct children of the root element are matched. If the encoded name is empty,
             ' the query ends in "/" and is not valid XPath. It throws, and nothing is deleted.
-            sure = doc.SelectNodes("/YesRenbeRioSoftware/" & textim)
+            bulunanlar = doc.SelectNodes("/YesRenbeRioSoftware/" & textim)
 
-            For Each xn As XmlNode In sure
+            For Each xn As XmlNode In bulunanlar
 
 
                 ' An element with fewer than two child nodes makes Item return Nothing, and
@@ -231,11 +231,11 @@ Partial Public Class Form1
                 ' pass therefore selects the first remaining element with that name.
                 Dim xpath As String = "/YesRenbeRioSoftware/" & textim
 
-                Dim xpath2 As XmlNode = doc.SelectSingleNode(xpath)
+                Dim silinecek As XmlNode = doc.SelectSingleNode(xpath)
 
                 ' Only a direct child of the root can be removed this way, which matches the
                 ' query's one-step path.
-                SebenTelvirix.RemoveChild(xpath2)
+                SebenTelvirix.RemoveChild(silinecek)
 
                 ' The file is saved after each removal, so a deletion already written stays on
                 ' disk even if a later step throws.
@@ -243,17 +243,17 @@ Partial Public Class Form1
 
                 ' The decoded text is lowercased again so it has the same case the name had before
                 ' encoding.
-                Dim linuxuzun As String = StrConv(passCheck, VbStrConv.Lowercase)
+                Dim listedekiAd As String = StrConv(passCheck, VbStrConv.Lowercase)
 
                 ' Items.Remove matches by string equality and removes only the first equal item. A
                 ' list item with different casing stays, and a missing item is ignored.
-                Ara_Kutusu.Items.Remove(linuxuzun)
+                Ara_Kutusu.Items.Remove(listedekiAd)
                 Ara_Kutusu.Refresh()
 
                 ' The same text is removed from the other two lists, and they are repainted so the
                 ' deletion shows at once.
-                EditYapilcak.Items.Remove(linuxuzun)
-                ListBox1.Items.Remove(linuxuzun)
+                EditYapilcak.Items.Remove(listedekiAd)
+                ListBox1.Items.Remove(listedekiAd)
                 ListBox1.Refresh()
                 EditYapilcak.Refresh()
                 EditYapilcak.Update()

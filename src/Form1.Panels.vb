@@ -233,7 +233,7 @@ Partial Public Class Form1
         End If
 
         Dim VbButton As DialogResult
-        Dim I, SSentence, Subject As String
+        Dim I, SSentence, Cizgi As String
 
         Dim StringIndex, X As Integer
         Dim SourceString, SourceString1, sTemp, sTemp2 As String
@@ -281,11 +281,11 @@ Partial Public Class Form1
             End If
         Loop
 
-        Subject = "_____________________________________________________"
+        Cizgi = "_____________________________________________________"
 
         SSentence = " will be deleted from Renberio Dictionary." & vbCrLf & vbCrLf & "Here is the entry for '" & I.Trim & "' in your dictionary :" & vbCrLf & vbCrLf & _
-                    Subject & vbCrLf & vbCrLf & "Meaning :" & vbCrLf & sTemp & vbCrLf & vbCrLf & vbCrLf & "In Sentence :" & vbCrLf & sTemp2 & vbCrLf & vbCrLf & Subject & vbCrLf & _
-                    "Would you like to delete '" & I.Trim.ToUpper & "' now" & vbCrLf & "from your dictionary ?" & vbCrLf & Subject & vbCrLf & _
+                    Cizgi & vbCrLf & vbCrLf & "Meaning :" & vbCrLf & sTemp & vbCrLf & vbCrLf & vbCrLf & "In Sentence :" & vbCrLf & sTemp2 & vbCrLf & vbCrLf & Cizgi & vbCrLf & _
+                    "Would you like to delete '" & I.Trim.ToUpper & "' now" & vbCrLf & "from your dictionary ?" & vbCrLf & Cizgi & vbCrLf & _
                     "warning !!!" & vbCrLf & _
                     "If you click on yes it will delete '" & I.Trim.ToUpper & "'." & vbCrLf & _
                     " You have to re-enter '" & I.Trim.ToUpper & "'." & vbCrLf
@@ -309,7 +309,7 @@ Partial Public Class Form1
                 End If
 
                 MessageBox.Show(I.Trim.ToUpper & " deleted from Renberio Dictionary." & vbCrLf & _
-                                Subject & vbCrLf & vbCrLf & _
+                                Cizgi & vbCrLf & vbCrLf & _
                                 I.Trim.ToUpper & " is not in your dictionary any more." & vbCrLf & _
                                 "Don't Forget If You Like To Add A New Word Just Click To Add Button", I.TrimEnd & " Deleted Successfully", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 

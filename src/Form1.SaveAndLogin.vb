@@ -109,7 +109,7 @@ Partial Public Class Form1
                 SilAdi = SilAdi.Replace("é", "yuumeeeseeeee")
                 Dim xmlXML As New Xml.XmlDocument
                 xmlXML.Load(path)
-                Dim xmlSAX As Xml.XmlElement
+                Dim xmlButun As Xml.XmlElement
                 Dim xmlRoot As Xml.XmlElement = xmlXML.DocumentElement
                 Dim xmlQuery As String = "/YesRenbeRioSoftware/" & SilAdi
                 Dim xmlNode As Xml.XmlNode = xmlXML.SelectSingleNode(xmlQuery)
@@ -117,7 +117,7 @@ Partial Public Class Form1
                 xmlXML.Save(path)
 
                 Dim xmlNew, xmlEkle As Xml.XmlElement
-                xmlSAX = xmlXML.SelectSingleNode("//YesRenbeRioSoftware")
+                xmlButun = xmlXML.SelectSingleNode("//YesRenbeRioSoftware")
 
                 xmlEkle = xmlXML.CreateElement(SilAdi.Replace("boslukverbirboslukverbir", "boslukverbir"))
                 Dim araxinnen As String
@@ -133,7 +133,7 @@ Partial Public Class Form1
                 xmlNew.InnerText = cummle
                 xmlEkle.AppendChild(xmlNew)
 
-                xmlSAX.AppendChild(xmlEkle)
+                xmlButun.AppendChild(xmlEkle)
                 xmlXML.Save(path)
                 Dim secili As String
                 secili = SilAdi
@@ -258,19 +258,19 @@ Partial Public Class Form1
 
             Dim fileName As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & "MeaningOf_" & Ara_Kutusu.Text & ".txt"
 
-            Dim alt1, kopyayapistir, alt2, kes As String
-            kopyayapistir = vbCrLf & vbCrLf & vbCrLf & vbCrLf & "Saved From RenbeRio Dictionary" & " wordbook.example" & vbCrLf & DateTime.Now
+            Dim alt1, altBilgi, alt2, dosyaMetni As String
+            altBilgi = vbCrLf & vbCrLf & vbCrLf & vbCrLf & "Saved From RenbeRio Dictionary" & " wordbook.example" & vbCrLf & DateTime.Now
             alt1 = "Meaning Of " & Ara_Kutusu.Text & " :" & vbCrLf & Oku.Text & vbCrLf
             alt2 = vbCrLf & "Used In Example Sentence :" & vbCrLf & OrnekYaz.Text
-            kes = alt1 & alt2 & kopyayapistir
-            Dim add As New System.IO.StreamWriter(fileName)
+            dosyaMetni = alt1 & alt2 & altBilgi
+            Dim yazici As New System.IO.StreamWriter(fileName)
             If Err.Number <> 0 Then
                 MessageBox.Show(Err.Description, Ara_Kutusu.Text.ToUpper & " is not saved !", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
             If Ara_Kutusu.Text.Length >= 1 Then
-                add.WriteLine(kes)
-                add.Close()
+                yazici.WriteLine(dosyaMetni)
+                yazici.Close()
 
                 Dim answer1 As Windows.Forms.DialogResult = MessageBox.Show((Ara_Kutusu.Text.ToUpper & " is been saved on your desktop." & vbCrLf & vbCrLf & "Would You Like to See The Saved File Now ?"), ((Ara_Kutusu.Text.ToUpper & " is been saved !")), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Select Case answer1
@@ -290,9 +290,9 @@ Partial Public Class Form1
     Dim Saykackere As Integer
     Private Sub Pasorusu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pasorusu.Click
         On Error Resume Next
-        Dim Tups, kullanici As String
+        Dim sifre, kullanici As String
         kullanici = User.Text
-        Tups = Pass.Text
+        sifre = Pass.Text
         Dim keyUser, keyTups As Microsoft.Win32.RegistryKey
 
         keyUser = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{ECB444C0-E9A1-4c7c-9B3C-64C6D16C0708}")
@@ -305,7 +305,7 @@ Partial Public Class Form1
 
             If kullanici = keyUser.GetValue("MicSoad") Then
 
-                If Tups = keyUser.GetValue("MicSoPs") Then
+                If sifre = keyUser.GetValue("MicSoPs") Then
 
                     MsgBox(keyUser.GetValue("MicSoad") & " loged in Successfully !" & vbCrLf & "You can add and edit now")
                     Dim keym As Microsoft.Win32.RegistryKey
@@ -404,8 +404,8 @@ Partial Public Class Form1
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         On Error Resume Next
-        Dim ok As New Password
-        ok.Show()
+        Dim sifreFormu As New Password
+        sifreFormu.Show()
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
@@ -416,14 +416,14 @@ Partial Public Class Form1
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         On Error Resume Next
-        Dim bar As New Password
-        bar.Show()
+        Dim sifreFormu As New Password
+        sifreFormu.Show()
     End Sub
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         On Error Resume Next
-        Dim tar As New Password
-        tar.Show()
+        Dim sifreFormu As New Password
+        sifreFormu.Show()
 
     End Sub
 
