@@ -293,7 +293,7 @@ Partial Public Class Form1
         Dim sifre, kullanici As String
         kullanici = User.Text
         sifre = Pass.Text
-        Dim keyUser, keyTups As Microsoft.Win32.RegistryKey
+        Dim keyUser As Microsoft.Win32.RegistryKey
 
         keyUser = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\{ECB444C0-E9A1-4c7c-9B3C-64C6D16C0708}")
 
